@@ -1,0 +1,658 @@
+Imports System.Xml.XPath
+Imports System.Xml.Serialization
+Imports System.Data.OleDb
+Imports Microsoft.VisualBasic
+Imports System.Text
+Partial Public Class frmwirelesssimulator
+    Inherits System.Windows.Forms.Form
+
+    Private Sub display_radiusserver_detailsingrid()
+
+        ' Only rows of the current exercise (qid) with userstatus set are listed. The insert
+        ' routine sets userstatus to True so that new servers appear here.
+        Dim cmdtoselectradiusdetails As OleDbCommand = New OleDbCommand("select * from tbl_radiusauthentication where qid=" & gcurqid & " and userstatus=yes", con)
+        Dim drradiusdetails As OleDbDataReader
+        drradiusdetails = cmdtoselectradiusdetails.ExecuteReader
+        Dim index As Integer
+        ' Clearing first keeps the counter index in step with Rows.Add, so row 0 is the first
+        ' record read. Without the clear, index would point at old rows instead of the new ones.
+        dgradiusserver.Rows.Clear()
+
+        While (drradiusdetails.Read())
+            Dim _serverind As Integer
+            Dim ipsec As Boolean
+            Dim networkuser As Boolean
+            Dim management As Boolean
+            Dim keywrapstring As String
+            Dim serveraddress As String
+
+            dgradiusserver.Rows.Add()
+            _serverind = drradiusdetails("serv_index")
+            ipsec = drradiusdetails("ipsec")
+            networkuser = drradiusdetails("networkuser")
+            management = drradiusdetails("management")
+            serveraddress = drradiusdetails("server_address")
+            If networkuser = True Then
+                dgradiusserver.Rows(index).Cells(0).Value = True
+            Else
+                dgradiusserver.Rows(index).Cells(0).Value = False
+            End If
+            If management = True Then
+                dgradiusserver.Rows(index).Cells(1).Value = True
+            Else
+                dgradiusserver.Rows(index).Cells(1).Value = False
+            End If
+
+            dgradiusserver.Rows(index).Cells(2).Value = _serverind
+            dgradiusserver.Rows(index).Cells(3).Value = serveraddress
+            ' The port column always shows 1812, whatever portnum is stored.
+            dgradiusserver.Rows(index).Cells(4).Value = "1812"
+            If ipsec = True Then
+                keywrapstring = "Enabled"
+                ' Column 5 is filled from the ipsec field as Enabled or Disabled.
+                dgradiusserver.Rows(index).Cells(5).Value = keywrapstring
+            Else
+                keywrapstring = "Disabled"
+                dgradiusserver.Rows(index).Cells(5).Value = keywrapstring
+            End If
+
+            ' Column 6 always shows Enabled, whatever serverstatus is stored.
+            dgradiusserver.Rows(index).Cells(6).Value = "Enabled"
+
+            index = index + 1
+        End While
+        drradiusdetails.Close()
+    End Sub
+
+    Private Sub display_radiusaccserver_detailsingrid()
+
+        ' This reads every row of tbl_radiusaccounting with no qid filter, unlike the
+        ' authentication grid.
+        Dim cmdtoselectradiusdetails As OleDbCommand = New OleDbCommand("select * from tbl_radiusaccounting ", con)
+        Dim drradiusdetails As OleDbDataReader
+        drradiusdetails = cmdtoselectradiusdetails.ExecuteReader
+        Dim index As Integer
+        dgradiusacc.Rows.Clear()
+        While (drradiusdetails.Read())
+            Dim _serverind As Integer
+            Dim keywrap As Boolean
+            Dim networkuser As Boolean
+            Dim keywrapstring As String
+            Dim serveraddress As String
+            Dim serverstatus As Boolean
+            dgradiusacc.Rows.Add()
+            _serverind = drradiusdetails("serv_index")
+            ' The key wrap column (4) is taken from the ipsec field.
+            keywrap = drradiusdetails("ipsec")
+            networkuser = drradiusdetails("networkuser")
+            serveraddress = drradiusdetails("server_address")
+            serverstatus = drradiusdetails("serverstatus")
+            If networkuser = True Then
+                dgradiusacc.Rows(index).Cells(0).Value = True
+            Else
+                dgradiusacc.Rows(index).Cells(0).Value = False
+            End If
+
+            dgradiusacc.Rows(index).Cells(1).Value = _serverind
+            dgradiusacc.Rows(index).Cells(2).Value = serveraddress
+            ' The port column always shows 1813, whatever portnum is stored.
+            dgradiusacc.Rows(index).Cells(3).Value = "1813"
+            If keywrap = True Then
+                keywrapstring = "Enabled"
+                dgradiusacc.Rows(index).Cells(4).Value = keywrapstring
+            Else
+                keywrapstring = "Disabled"
+                dgradiusacc.Rows(index).Cells(4).Value = keywrapstring
+            End If
+            If serverstatus = True Then
+                dgradiusacc.Rows(index).Cells(5).Value = "Enabled"
+            ElseIf serverstatus = False Then
+                dgradiusacc.Rows(index).Cells(5).Value = "Disabled"
+            End If
+
+            index = index + 1
+        End While
+        drradiusdetails.Close()
+    End Sub
+
+    Private Sub insert_radiusserver_details()
+        Dim serverstatus, keywrap, rfcsupport As Boolean
+        Dim networkuser, ipsecv, managementv As Boolean
+        If chkkeywrap1.Checked = True Then
+            keywrap = True
+        Else
+            keywrap = False
+        End If
+        If cboserverstatus.Text = "Enabled" Then
+            serverstatus = True
+        Else
+            serverstatus = False
+        End If
+        If cboserverrfcsupport.Text = "Enabled" Then
+            rfcsupport = True
+        Else
+            rfcsupport = False
+        End If
+        If chknetworkuser.Checked = True Then
+            networkuser = True
+        Else
+            networkuser = False
+        End If
+        If chkipsec.Checked = True Then
+            ipsecv = True
+        Else
+            ipsecv = False
+        End If
+        If chkmanagement.Checked = True Then
+            managementv = True
+        Else
+            managementv = False
+        End If
+
+        ' OLE DB binds ? markers by position and ignores the names given to AddWithValue, so the
+        ' three AddWithValue calls below must stay in the order server_address,
+        ' sharedsecretformat, sharedscrettext. The Boolean values are joined into the SQL as the
+        ' words True and False.
+        Dim cmdtoinsertnetworkaddress As OleDbCommand = New OleDbCommand("insert into tbl_radiusauthentication" _
+        & "(serv_index,server_address,sharedsecretformat,sharedscrettext, keywrap,portnum,serverstatus,supportrfc,servertimeout,networkuser,Management,ipsec,qid,userstatus,AnsCor)" _
+                & " values (" & cboserverindex.Text & ",?,?,?," _
+        & keywrap & "," & Val(txtportnum.Text) & "," & serverstatus & "," & rfcsupport & "," & Val(txtservertimeout.Text) & "," & networkuser _
+        & "," & managementv & "," & ipsecv & "," & gcurqid & "," & True & "," & True & ")", con)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@server_address", txtserveripadd.Text)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@sharedsecretformat", cbosharedsecretformat.Text)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@sharedscrettext", txtsharedsecret.Text)
+        cmdtoinsertnetworkaddress.ExecuteNonQuery()
+    End Sub
+
+    Private Sub update_radiusserver_details()
+        ' The label text is the screen mode and must match exactly. The list screen saves only the
+        ' grid check boxes, and the Edit screen saves the form fields.
+        If lblradiusdescription.Text = "RADIUS Authentication Servers" Then
+
+            update_radius_datagriddetails()
+        ElseIf lblradiusdescription.Text = "RADIUS Authentication Servers > Edit" Then
+            update_radiusserver_authenticationdetails()
+        End If
+    End Sub
+
+
+    Private Sub update_radiusserver_authenticationdetails()
+        Dim serverstatus, keywrap, rfcsupport As Boolean
+        Dim networkuser, ipsecv, managementv As Boolean
+        If chkkeywrap1.Checked = True Then
+            keywrap = True
+        Else
+            keywrap = False
+        End If
+        If cboserverstatus.Text = "Enabled" Then
+            serverstatus = True
+        Else
+            serverstatus = False
+        End If
+        If cboserverrfcsupport.Text = "Enabled" Then
+            rfcsupport = True
+        Else
+            rfcsupport = False
+        End If
+        If chknetworkuser.Checked = True Then
+            networkuser = True
+        Else
+            networkuser = False
+        End If
+        If chkipsec.Checked = True Then
+            ipsecv = True
+        Else
+            ipsecv = False
+        End If
+        If chkmanagement.Checked = True Then
+            managementv = True
+        Else
+            managementv = False
+        End If
+
+        Dim cmdtoinsertnetworkaddress As OleDbCommand = New OleDbCommand("update tbl_radiusauthentication" _
+        & " set sharedsecretformat=?,sharedscrettext=?,keywrap=" & keywrap & ",serverstatus=" & serverstatus & ",supportrfc=" _
+        & rfcsupport & ",servertimeout=" & Val(txtservertimeout.Text) & ",networkuser=" & networkuser _
+        & ",Management=" & managementv & ",ipsec=" & ipsecv _
+        & " where serv_index=" & lblserverind.Text & " and qid=" & gcurqid & "", con)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@sharedsecretformat", cbosharedsecretformat.Text)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@sharedscrettext", txtsharedsecret.Text)
+        cmdtoinsertnetworkaddress.ExecuteNonQuery()
+
+    End Sub
+
+
+    ''' <summary>
+    ''' For every grid row, only networkuser and management are written back, keyed by the server
+    ''' index in column 2. The grid is then reloaded from the database.
+    ''' </summary>
+    Private Sub update_radius_datagriddetails()
+        Dim managementv, networkuser As Boolean
+        Dim index As Integer = 0
+        If dgradiusserver.Rows.Count > 0 Then
+            For index = 0 To dgradiusserver.Rows.Count - 1
+
+                Dim serverindex As Integer
+                ' This depends on the column layout set in display_radiusserver_detailsingrid: 0
+                ' network user, 1 management, 2 index.
+                serverindex = dgradiusserver.Rows(index).Cells(2).Value
+                If dgradiusserver.Rows(index).Cells(0).Value = True Then
+                    networkuser = True
+                Else
+                    networkuser = False
+                End If
+                If dgradiusserver.Rows(index).Cells(1).Value = True Then
+                    managementv = True
+                Else
+                    managementv = False
+                End If
+                Dim cmdtoupdaterow As OleDbCommand = New OleDbCommand("update tbl_radiusauthentication" _
+                                   & " set networkuser=" & networkuser & ",management=" _
+                                   & managementv & " where serv_index=" & serverindex & " and qid=" & gcurqid & "", con)
+                cmdtoupdaterow.ExecuteNonQuery()
+            Next
+            ' The reload happens only when the grid had at least one row.
+            display_radiusserver_detailsingrid()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Checks run in order and stop at the first failure, so the user sees one message at a time.
+    ''' The return value is True only if every check passes.
+    ''' </summary>
+    Private Function validate_radius_server_controls() As Boolean
+        validate_radius_server_controls = True
+        Dim existserverind As Integer
+        Dim serveripaddss As Boolean
+        If txtserveripadd.Text = "" Then
+            MsgBox("Please enter server ip address")
+            validate_radius_server_controls = False
+            Exit Function
+        End If
+        serveripaddss = CheckValidate(txtserveripadd.Text)
+        If serveripaddss = False Then
+            MsgBox("Please enter valid ip address")
+            validate_radius_server_controls = False
+            Exit Function
+        End If
+        ' LDAP screens reuse the same text boxes: txtsharedsecret holds the User Base DN and
+        ' txtconfirmsharedsecret holds the User attribute. The save routines map them to
+        ' user_basedn and user_attribute the same way.
+        If strradiustext = "auth" Or strradiustext = "acc" Then
+            If txtsharedsecret.Text = "" Then
+                MsgBox("Shared secret attribute is mandatory,please specify it")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+            If txtconfirmsharedsecret.Text = "" Then
+                MsgBox("Confirm Shared secret attribute is mandatory,please specify it")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+            If IsAlphaNum1(txtsharedsecret.Text) = False Then
+                MsgBox("Shared secret is alphanumeric")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+            Dim tsharedsecret As String = txtsharedsecret.Text
+            Dim tconfirmsharedsecret As String = txtconfirmsharedsecret.Text
+            ' Both values are upper-cased before comparing, so "Abc1" and "abc1" count as
+            ' matching.
+            If UCase(tsharedsecret) <> UCase(tconfirmsharedsecret) Then
+                MsgBox("Shared secret doesn't match with confirm shared secret")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+        ElseIf strradiustext = "ldap" Then
+            If txtsharedsecret.Text = "" Then
+                MsgBox("User  Base DN is mandatory,please specify it")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+            If txtconfirmsharedsecret.Text = "" Then
+                MsgBox("User attribute is mandatory,please specify it")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+            If txtuserobjecttype.Text = "" Then
+                MsgBox("User object type is mandatory,please specify it")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+            If IsAlphaNum1(txtsharedsecret.Text) = False Then
+                MsgBox("User Base DN is alphanumeric")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+            If IsAlphaNum1(txtconfirmsharedsecret.Text) = False Then
+                MsgBox("User Attribute is alphanumeric")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+            If IsAlphaNum1(txtuserobjecttype.Text) = False Then
+                MsgBox("User Object type is alphanumeric")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+        End If
+
+        If System.Text.RegularExpressions.Regex.IsMatch(txtservertimeout.Text, "[ ^ 0-9]") = False Then
+            MsgBox("Server timeout invalid value,please specify a number")
+            validate_radius_server_controls = False
+            Exit Function
+        End If
+        ' The duplicate address check runs only on the New screens. Edit screens skip it.
+        If lblradiusdescription.Text = "LDAP Servers > New" Or lblradiusdescription.Text = "RADIUS Accounting Servers > New" Or lblradiusdescription.Text = "RADIUS Authentication Servers > New" Then
+            existserverind = check_radiusserveripaddress_exists()
+            If existserverind = True Then
+                MsgBox("Server with same ip address already exists")
+                validate_radius_server_controls = False
+                Exit Function
+            End If
+        End If
+    End Function
+
+    ''' <summary>
+    ''' strradiustext must be auth, acc or ldap so that a table name is chosen. The match is on
+    ''' server_address only, across all rows of that table.
+    ''' </summary>
+    Private Function check_radiusserveripaddress_exists() As Boolean
+        Dim cmdtoselectserverip As OleDbCommand
+        Dim drserverip As OleDbDataReader
+        Dim lngradiustablename As String = ""
+        If strradiustext = "auth" Then
+            lngradiustablename = "tbl_radiusauthentication"
+        ElseIf strradiustext = "acc" Then
+            lngradiustablename = "tbl_radiusaccounting"
+        ElseIf strradiustext = "ldap" Then
+            lngradiustablename = "tbl_ldap"
+        End If
+        cmdtoselectserverip = New OleDbCommand("select * from " & lngradiustablename & " where server_address=?", con)
+        cmdtoselectserverip.Parameters.AddWithValue("@server_address", txtserveripadd.Text)
+        drserverip = cmdtoselectserverip.ExecuteReader
+        If drserverip.HasRows = True Then
+            check_radiusserveripaddress_exists = True
+        Else
+            check_radiusserveripaddress_exists = False
+        End If
+        ' The reader is closed before returning so the shared connection can run the next command.
+        drserverip.Close()
+    End Function
+
+
+    ''' <summary>
+    ''' The Like pattern matches any text holding a character outside 0-9, A-Z and a-z, so the
+    ''' result is True only when every character is an ASCII letter or digit. For example, "abc12"
+    ''' gives True and "ab-1" gives False. Empty text has no such character and gives True.
+    ''' </summary>
+    Private Function IsAlphaNum1(ByVal sString As String) As Boolean
+        If Not sString Like "*[!0-9A-Za-z]*" Then
+            IsAlphaNum1 = True
+        Else
+            IsAlphaNum1 = False
+        End If
+    End Function
+
+    ''' <summary>
+    ''' strradiustext picks the server kind and the label text picks the list, New or Edit screen.
+    ''' The database changes only when gblnuserres is False. On New and Edit, a failed validation
+    ''' exits before the controls are switched back. When gblnuserres is True, the controls are
+    ''' switched without saving.
+    ''' </summary>
+    Private Sub butradiusapply_Click(sender As Object, e As EventArgs) Handles butradiusapply.Click
+        If strradiustext = "auth" Then
+            ' The list screen saves the grid check boxes directly, with no field validation.
+            If lblradiusdescription.Text = "RADIUS Authentication Servers" Then
+                If gblnuserres = False Then
+                    update_radiusserver_details()
+                End If
+                'Radius server validations
+            ElseIf lblradiusdescription.Text = "RADIUS Authentication Servers > New" Then
+                If gblnuserres = False Then
+                    Dim existserverind As Boolean
+                    existserverind = validate_radius_server_controls()
+                    If existserverind = False Then
+                        Exit Sub
+                    End If
+                    insert_radiusserver_details()
+                End If
+                procto_visible_radiuscontrols()
+            ElseIf lblradiusdescription.Text = "RADIUS Authentication Servers > Edit" Then
+                If gblnuserres = False Then
+                    Dim existserverind As Boolean
+                    existserverind = validate_radius_server_controls()
+                    If existserverind = False Then
+                        Exit Sub
+                    End If
+                    update_radiusserver_details()
+                End If
+                procto_visible_radiuscontrols()
+            End If
+        ElseIf strradiustext = "acc" Then
+            If lblradiusdescription.Text = "RADIUS Accounting Servers" Then
+                If gblnuserres = False Then
+                    update_radiusserver_accountingdetails()
+                End If
+                'Radius server validations
+            ElseIf lblradiusdescription.Text = "RADIUS Accounting Servers > New" Then
+                If gblnuserres = False Then
+                    Dim existserverind As Boolean
+                    existserverind = validate_radius_server_controls()
+                    If existserverind = False Then
+                        Exit Sub
+                    End If
+                    insert_radiusaccserver_details()
+                End If
+                procto_visible_radiusacccontrols()
+            ElseIf lblradiusdescription.Text = "RADIUS Accounting Servers > Edit" Then
+                If gblnuserres = False Then
+                    Dim existserverind As Boolean
+                    existserverind = validate_radius_server_controls()
+                    If existserverind = False Then
+                        Exit Sub
+                    End If
+                    update_radiusserver_accountingdetails()
+                End If
+                procto_visible_radiusacccontrols()
+            End If
+        ElseIf strradiustext = "ldap" Then
+            If lblradiusdescription.Text = "LDAP Servers" Then
+                If gblnuserres = False Then
+                    update_ldap_details()
+                End If
+            ElseIf lblradiusdescription.Text = "LDAP Servers > New" Then
+                If gblnuserres = False Then
+                    Dim existserverind As Boolean
+                    existserverind = validate_radius_server_controls()
+                    If existserverind = False Then
+                        Exit Sub
+                    End If
+                    insert_ldap_details()
+                End If
+                proctovisiblecontrolsfor_ldap()
+            ElseIf lblradiusdescription.Text = "LDAP Servers > Edit" Then
+                If gblnuserres = False Then
+                    Dim existserverind As Boolean
+                    existserverind = validate_radius_server_controls()
+                    If existserverind = False Then
+                        Exit Sub
+                    End If
+                    update_ldap_details()
+                End If
+                proctovisiblecontrolsfor_ldap()
+            End If
+        End If
+    End Sub
+    Private Sub update_ldap_details()
+        Dim serverstatus, keywrap, rfcsupport As Boolean
+        Dim networkuser, ipsecv, managementv As Boolean
+        If chkkeywrap1.Checked = True Then
+            keywrap = True
+        Else
+            keywrap = False
+        End If
+        If cboserverstatus.Text = "Enabled" Then
+            serverstatus = True
+        Else
+            serverstatus = False
+        End If
+        If cboserverrfcsupport.Text = "Enabled" Then
+            rfcsupport = True
+        Else
+            rfcsupport = False
+        End If
+        If chknetworkuser.Checked = True Then
+            networkuser = True
+        Else
+            networkuser = False
+        End If
+        If chkipsec.Checked = True Then
+            ipsecv = True
+        Else
+            ipsecv = False
+        End If
+        If chkmanagement.Checked = True Then
+            managementv = True
+        Else
+            managementv = False
+        End If
+
+        ' In LDAP mode, cbosharedsecretformat feeds simple_bind, txtsharedsecret feeds user_basedn
+        ' and txtconfirmsharedsecret feeds user_attribute. The ? order here must match the
+        ' AddWithValue order below. The row is chosen by serv_index alone, with no qid filter.
+        Dim cmdtoinsertnetworkaddress As OleDbCommand = New OleDbCommand("update tbl_ldap" _
+        & " set simple_bind=?,user_basedn=?,user_attribute=?,user_object_type=?" _
+        & ",serverstatus=" _
+        & serverstatus & ",servertimeout=" & Val(txtservertimeout.Text) & "" _
+        & " where serv_index=" & lblserverind.Text & "", con)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@simple_bind", cbosharedsecretformat.Text)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_basedn", txtsharedsecret.Text)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_attribute", txtconfirmsharedsecret.Text)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_object_type", txtuserobjecttype.Text)
+        cmdtoinsertnetworkaddress.ExecuteNonQuery()
+
+    End Sub
+
+    Private Sub insert_ldap_details()
+        Dim serverstatus As Boolean
+        If cboserverstatus.Text = "Enabled" Then
+            serverstatus = True
+        Else
+            serverstatus = False
+        End If
+        Dim cmdtoinsertnetworkaddress As OleDbCommand
+        ' The four ? markers are bound in the order of the AddWithValue calls: server_address,
+        ' simple_bind, user_basedn, user_attribute, then user_object_type after portnum.
+        ' Reordering either side puts values in the wrong columns. Unlike the authentication
+        ' insert, no qid or userstatus is written.
+        cmdtoinsertnetworkaddress = New OleDbCommand("insert into tbl_ldap" _
+              & "(serv_index,server_address,simple_bind,user_basedn,user_attribute,portnum,user_object_type,servertimeout,serverstatus)" _
+              & " values (" & cboserverindex.Text _
+              & ",?,?" _
+              & ",?,?" _
+              & "," & Val(txtportnum.Text) & ",?" _
+              & "," & Val(txtservertimeout.Text) & "," _
+              & serverstatus & ")", con)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@server_address", txtserveripadd.Text)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@simple_bind", cbosharedsecretformat.Text)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_basedn", txtsharedsecret.Text)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_attribute", txtconfirmsharedsecret.Text)
+        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_object_type", txtuserobjecttype.Text)
+        cmdtoinsertnetworkaddress.ExecuteNonQuery()
+
+    End Sub
+
+    Private Sub update_radiusserver_accountingdetails()
+        If lblradiusdescription.Text = "RADIUS Accounting Servers" Then
+
+            update_radius_accdatagriddetails()
+        ElseIf lblradiusdescription.Text = "RADIUS Accounting Servers > Edit" Then
+            update_radiusserver_accdetails()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Only networkuser is written back for each grid row, keyed by the server index in column 1,
+    ''' with no qid filter. The grid is then reloaded.
+    ''' </summary>
+    Private Sub update_radius_accdatagriddetails()
+        Dim networkuser As Boolean
+        Dim index As Integer = 0
+        If dgradiusacc.Rows.Count > 0 Then
+            For index = 0 To dgradiusacc.Rows.Count - 1
+
+                Dim serverindex As Integer
+                serverindex = dgradiusacc.Rows(index).Cells(1).Value
+
+                If dgradiusacc.Rows(index).Cells(0).Value = True Then
+                    networkuser = True
+                Else
+                    networkuser = False
+                End If
+
+                Dim cmdtoupdaterow As OleDbCommand = New OleDbCommand("update tbl_radiusaccounting" _
+                                   & " set networkuser=" & networkuser & " where serv_index=" & serverindex _
+                                  & "", con)
+                cmdtoupdaterow.ExecuteNonQuery()
+            Next
+            display_radiusserver_detailsingridforaccounting()
+        End If
+
+    End Sub
+
+
+    ''' <summary>
+    ''' This fills dgradiusacc with the same columns and values as
+    ''' display_radiusaccserver_detailsingrid, so the two must be changed together.
+    ''' </summary>
+    Private Sub display_radiusserver_detailsingridforaccounting()
+        Dim cmdtoselectradiusdetails As OleDbCommand = New OleDbCommand("select * from tbl_radiusaccounting ", con)
+        Dim drradiusdetails As OleDbDataReader
+        drradiusdetails = cmdtoselectradiusdetails.ExecuteReader
+        Dim index As Integer
+        dgradiusacc.Rows.Clear()
+        While (drradiusdetails.Read())
+
+            Dim _serverind As Integer
+            Dim keywrap As Boolean
+            Dim networkuser As Boolean
+            Dim keywrapstring As String
+            Dim serveraddress As String
+            Dim serverstatus As Boolean
+            dgradiusacc.Rows.Add()
+            _serverind = drradiusdetails("serv_index")
+            keywrap = drradiusdetails("ipsec")
+            networkuser = drradiusdetails("networkuser")
+
+            serveraddress = drradiusdetails("server_address")
+            serverstatus = drradiusdetails("serverstatus")
+            If networkuser = True Then
+                dgradiusacc.Rows(index).Cells(0).Value = True
+            Else
+                dgradiusacc.Rows(index).Cells(0).Value = False
+            End If
+
+            dgradiusacc.Rows(index).Cells(1).Value = _serverind
+            dgradiusacc.Rows(index).Cells(2).Value = serveraddress
+            dgradiusacc.Rows(index).Cells(3).Value = "1813"
+            If keywrap = True Then
+                keywrapstring = "Enabled"
+                dgradiusacc.Rows(index).Cells(4).Value = keywrapstring
+            Else
+                keywrapstring = "Disabled"
+                dgradiusacc.Rows(index).Cells(4).Value = keywrapstring
+            End If
+            If serverstatus = True Then
+                dgradiusacc.Rows(index).Cells(5).Value = "Enabled"
+            ElseIf serverstatus = False Then
+                dgradiusacc.Rows(index).Cells(5).Value = "Disabled"
+            End If
+
+            index = index + 1
+        End While
+        drradiusdetails.Close()
+    End Sub
+
+
+End Class
