@@ -62,6 +62,7 @@ Partial Public Class frmwirelesssimulator
         ' panel is shown.
         Call procto_endisbuttons()
         Call procto_vis_inviscontrols()
+        If gblnuserres = False Then Call procto_keep_wireless_details()
 
         panelmonitormain.Visible = True
         panelmonitormain.Dock = DockStyle.Fill
@@ -132,8 +133,8 @@ Partial Public Class frmwirelesssimulator
         objimglistprofile.Images.Add(New Bitmap(1, 1))
         ' Both pictures must sit beside the executable, since Image.FromFile throws if a file is
         ' missing. A new ImageList is built on every view switch.
-        objimglistprofile.Images.Add((Image.FromFile(My.Application.Info.DirectoryPath & "\" & "img_rightarrow.jpg")))
-        objimglistprofile.Images.Add((Image.FromFile(My.Application.Info.DirectoryPath & "\" & "img_downarrow.jpg")))
+        objimglistprofile.Images.Add((Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "img_rightarrow.jpg"))))
+        objimglistprofile.Images.Add((Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "img_downarrow.jpg"))))
         treDevices.ImageList = objimglistprofile
         ' Nodes without their own index fall back to the blank bitmap, so only nodes that set
         ' index 1 show an arrow.

@@ -100,6 +100,61 @@ Partial Public Class frmwirelesssimulator
         End Select
     End Sub
 
+    ''' <summary>
+    ''' The rows that Cancel & Exit puts back: the question's own rows (qid) and the server tables
+    ''' that belong to no question.
+    ''' </summary>
+    Private ReadOnly strkepttables() As String = {"tbl_wirelesscontroller_qusans where qid=?", "tbl_wlans where qid=?",
+        "tbl_layer3sec where qid=?", "tbl_qosprofile where qid=?", "tbl_controller_interfacedetails where qid=?",
+        "tbl_radiusauthentication where qid=?", "tbl_radiusaccounting", "tbl_ldap"}
+    Private ReadOnly lstkeptrows As New List(Of Object())
+
+    ''' <summary>
+    ''' Keeps each row as it stood when the window opened: its table, column names and values.
+    ''' </summary>
+    Private Sub procto_keep_wireless_details()
+        Dim cmd As OleDbCommand
+        Dim rdr As OleDbDataReader
+        lstkeptrows.Clear()
+        For Each strtable As String In strkepttables
+            cmd = New OleDbCommand("select * from " & strtable, con)
+            If strtable.Contains("?") Then cmd.Parameters.AddWithValue("@qid", gcurqid)
+            rdr = cmd.ExecuteReader
+            Do While rdr.Read
+                Dim strcolumns(rdr.FieldCount - 1) As String
+                Dim objvalues(rdr.FieldCount - 1) As Object
+                For i As Integer = 0 To rdr.FieldCount - 1
+                    strcolumns(i) = rdr.GetName(i)
+                    objvalues(i) = rdr.Item(i)
+                Next
+                lstkeptrows.Add(New Object() {strtable.Split(" "c)(0), strcolumns, objvalues})
+            Loop
+            rdr.Close()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Discards the learner's work on the question: the rows its applies added or changed, and the
+    ''' stored answer, go back to what procto_keep_wireless_details kept.
+    ''' </summary>
+    Private Sub procto_delete_wireless_details()
+        Dim cmd As OleDbCommand
+        For Each strtable As String In strkepttables
+            cmd = New OleDbCommand("delete * from " & strtable, con)
+            If strtable.Contains("?") Then cmd.Parameters.AddWithValue("@qid", gcurqid)
+            cmd.ExecuteNonQuery()
+        Next
+        For Each objrow As Object() In lstkeptrows
+            Dim strcolumns() As String = objrow(1)
+            cmd = New OleDbCommand("insert into " & objrow(0) & "(" & Join(strcolumns, ",") & ") values(" &
+                                   String.Join(",", Enumerable.Repeat("?", strcolumns.Length)) & ")", con)
+            For Each objvalue As Object In objrow(2)
+                cmd.Parameters.AddWithValue("?", objvalue)
+            Next
+            cmd.ExecuteNonQuery()
+        Next
+    End Sub
+
     Private Sub save_wireles_simulator_ans()
         Dim tblname As String = ""
         Dim fieldtype As String = ""
