@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 ''' <summary>
 ''' Show Answer / View Correct Answer: the question's correct answer, one field a line, and in
 ''' review mode the learner's stored answer beside it.
