@@ -16,7 +16,21 @@ Partial Public Class frmwirelesssimulator
     ''' Delete raises no KeyPress, so it has to be blocked here in KeyDown to keep the text from
     ''' being erased.
     ''' </summary>
-    Private Sub cbosnmpv3mode_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cbosnmpv3mode.KeyDown
+    Private Sub cbosnmpv3mode_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles cbosnmpv3mode.KeyDown,
+        cboallowsshsession.KeyDown, cboallowtelnetsesion.KeyDown, cboapfallback.KeyDown, cboapmulticastmode.KeyDown,
+        cboauthkeymgmt.KeyDown, cbobaudrate.KeyDown, cbobroadcastforwarding.KeyDown, cbobufloglevel.KeyDown, cbocommandfiletype.KeyDown,
+        cbocommandtransfermode.KeyDown, cbocommday.KeyDown, cbocommhour.KeyDown, cbocommmonth.KeyDown, cboconsoleloglevel.KeyDown,
+        cboeapcertissuer.KeyDown, cboeapprofname.KeyDown, cbofastssidchange.KeyDown, cboflowcontrolmode.KeyDown,
+        cbointeditaclname.KeyDown, cbointerfacegroup.KeyDown, cbolayer2security.KeyDown, cbolayer3sec.KeyDown,
+        cboldapserv1.KeyDown, cboldapserv2.KeyDown, cboldapserv3.KeyDown, cbomacdelimeter.KeyDown, cbomaxtelnetsession.KeyDown,
+        cbonetwanprofile.KeyDown, cbopreauthacl.KeyDown, cbopskformat.KeyDown, cboqos.KeyDown, cboqosprotocol.KeyDown,
+        cboradiopolicy.KeyDown, cboradiusaccserv1.KeyDown, cboradiusaccserv2.KeyDown, cboradiusaccserv3.KeyDown,
+        cboradiusauthserv1.KeyDown, cboradiusauthserv2.KeyDown, cboradiusauthserv3.KeyDown, cbosecmacfilter1.KeyDown,
+        cbosecmacfilter2.KeyDown, cboserverindex.KeyDown, cboserverrfcsupport.KeyDown, cboserverstatus.KeyDown,
+        cbosharedsecretformat.KeyDown, cbosnmpv1mode.KeyDown, cbostationidtype.KeyDown, cbosyslogfacility.KeyDown,
+        cbosysloglevel.KeyDown, cbotacacssecretformat.KeyDown, cbotacacsserverstatus.KeyDown, cbotacacsservindex.KeyDown,
+        cbowebauthproxyredmode.KeyDown, cbowebauthtype.KeyDown, cbowebradiusauth.KeyDown, cbowlanid.KeyDown, cbowlans.KeyDown,
+        cbowlantype.KeyDown, cbowmmpolicy.KeyDown, cbosnmpv2cmode.KeyDown
         If e.KeyCode = Keys.Delete Then e.Handled = True
     End Sub
 
@@ -24,7 +38,21 @@ Partial Public Class frmwirelesssimulator
     ''' Same as the v2c box: every typed character is swallowed, so only a list pick changes the
     ''' value.
     ''' </summary>
-    Private Sub cbosnmpv3mode_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles cbosnmpv3mode.KeyPress
+    Private Sub cbosnmpv3mode_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs) Handles cbosnmpv3mode.KeyPress,
+        cboallowsshsession.KeyPress, cboallowtelnetsesion.KeyPress, cboapfallback.KeyPress, cboapmulticastmode.KeyPress,
+        cboauthkeymgmt.KeyPress, cbobaudrate.KeyPress, cbobroadcastforwarding.KeyPress, cbobufloglevel.KeyPress,
+        cbocommandfiletype.KeyPress, cbocommandtransfermode.KeyPress, cbocommday.KeyPress, cbocommhour.KeyPress,
+        cbocommmonth.KeyPress, cboconsoleloglevel.KeyPress, cboeapcertissuer.KeyPress, cboeapprofname.KeyPress,
+        cbofastssidchange.KeyPress, cboflowcontrolmode.KeyPress, cbointeditaclname.KeyPress, cbointerfacegroup.KeyPress,
+        cbolayer2security.KeyPress, cbolayer3sec.KeyPress, cboldapserv1.KeyPress, cboldapserv2.KeyPress, cboldapserv3.KeyPress,
+        cbomacdelimeter.KeyPress, cbomaxtelnetsession.KeyPress, cbonetwanprofile.KeyPress, cbopreauthacl.KeyPress,
+        cbopskformat.KeyPress, cboqos.KeyPress, cboqosprotocol.KeyPress, cboradiopolicy.KeyPress, cboradiusaccserv1.KeyPress,
+        cboradiusaccserv2.KeyPress, cboradiusaccserv3.KeyPress, cboradiusauthserv1.KeyPress, cboradiusauthserv2.KeyPress,
+        cboradiusauthserv3.KeyPress, cbosecmacfilter1.KeyPress, cbosecmacfilter2.KeyPress, cboserverindex.KeyPress,
+        cboserverrfcsupport.KeyPress, cboserverstatus.KeyPress, cbosharedsecretformat.KeyPress, cbosnmpv1mode.KeyPress,
+        cbostationidtype.KeyPress, cbosyslogfacility.KeyPress, cbosysloglevel.KeyPress, cbotacacssecretformat.KeyPress,
+        cbotacacsserverstatus.KeyPress, cbotacacsservindex.KeyPress, cbowebauthproxyredmode.KeyPress, cbowebauthtype.KeyPress,
+        cbowebradiusauth.KeyPress, cbowlanid.KeyPress, cbowlans.KeyPress, cbowlantype.KeyPress, cbowmmpolicy.KeyPress
         If e.KeyChar = Chr(Keys.Back) Then e.Handled = True Else e.Handled = True
     End Sub
 
