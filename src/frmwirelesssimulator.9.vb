@@ -471,11 +471,131 @@ Partial Public Class frmwirelesssimulator
         ' Only the profile name, layer 3 security and pre-auth ACL are parameters, bound in that
         ' order. The other flags are joined in as True or False literals. userstatus and AnsCor
         ' are always True.
-        cmdins = New OleDbCommand("insert into tbl_layer3sec(wlanprofname,layer3sec,webpolicy,layer3authentication,layer3passthrough,layer3condwebrequest,layer3splashwebrequest,preauthacl,overrideglobalconfig,qid,userstatus,AnsCor) values(?,?," & blnwebpolicy & "," & blnlayer3auth & "," & blnlayer3passthru & "," & blnsplashwebreq & "," & blncondwebreq & ",?," & blnoverrglobalconfig & "," & gcurqid & "," & True & "," & True & ")", con)
+        cmdins = New OleDbCommand("insert into tbl_layer3sec(wlanprofname,layer3sec,webpolicy,layer3authentication,layer3passthrough,layer3condwebrequest,layer3splashwebrequest,preauthacl,overrideglobalconfig,qid,userstatus,AnsCor) values(?,?," & blnwebpolicy & "," & blnlayer3auth & "," & blnlayer3passthru & "," & blncondwebreq & "," & blnsplashwebreq & ",?," & blnoverrglobalconfig & "," & gcurqid & "," & True & "," & True & ")", con)
         cmdins.Parameters.AddWithValue("?", strwlanprofname)
         cmdins.Parameters.AddWithValue("?", cbolayer3sec.Text)
         cmdins.Parameters.AddWithValue("?", cbopreauthacl.Text)
         cmdins.ExecuteNonQuery()
 
+    End Sub
+    ''' <summary>
+    ''' Shows the WLAN > New entry: type, profile name, SSID, WLAN ID, Apply and Back.
+    ''' </summary>
+    Private Sub procto_vis_wlannewcontrols()
+        lblwlantype.Visible = True
+        cbowlantype.Visible = True
+        lblwlanprfname.Visible = True
+        txtwlanprofname.Visible = True
+        lblwlanssid.Visible = True
+        txtwlanssid.Visible = True
+        lblwlanid.Visible = True
+        cbowlanid.Visible = True
+        butwlansapply.Visible = True
+        butwlansback.Visible = True
+    End Sub
+    ''' <summary>
+    ''' Checks run in order and stop at the first failure. The profile name is the key of the
+    ''' question's WLAN and layer 3 rows, so it must be given and not be held already; the insert
+    ''' also needs a WLAN ID.
+    ''' </summary>
+    Private Function validate_wlanprofile() As Boolean
+        validate_wlanprofile = True
+        If txtwlanprofname.Text = "" Then
+            MsgBox("Please enter profile name")
+            validate_wlanprofile = False
+            Exit Function
+        End If
+        Dim cmdprofname As New OleDbCommand("select * from tbl_wlans where wlanprofname=? and qid=?", con)
+        cmdprofname.Parameters.AddWithValue("?", txtwlanprofname.Text)
+        cmdprofname.Parameters.AddWithValue("?", gcurqid)
+        Dim drprofname As OleDbDataReader = cmdprofname.ExecuteReader
+        If drprofname.HasRows = True Then
+            MsgBox("Wlan with same profile name already exists")
+            validate_wlanprofile = False
+            drprofname.Close()
+            Exit Function
+        End If
+        drprofname.Close()
+        ' The ID list is empty once the question holds WLAN ID 16.
+        If cbowlanid.Text = "" Then
+            MsgBox("Please select wlan id")
+            validate_wlanprofile = False
+            Exit Function
+        End If
+    End Function
+    ''' <summary>
+    ''' Writes the edit tabs back to the question's tbl_wlans and tbl_layer3sec rows of the
+    ''' profile, with the values worked out as save_wlandetails works them out.
+    ''' </summary>
+    Private Sub update_wlans_details()
+        Dim strauthcypher As String
+        Dim strlayer3sec As String
+        Dim cmdupd As OleDbCommand
+        If chkwpaaes.Checked = True And chkwpatkip.Checked = False Then
+            strauthcypher = "AES"
+        ElseIf chkwpaaes.Checked = False And chkwpatkip.Checked = True Then
+            strauthcypher = "TKIP"
+        ElseIf chkwpaaes.Checked = True And chkwpatkip.Checked = True Then
+            strauthcypher = "Both"
+        Else
+            strauthcypher = "NA"
+        End If
+        If txtpskformat.Text = "" Then txtpskformat.Text = "NA"
+        strlayer3sec = cboeapprofname.Text
+        If strlayer3sec = "" Then strlayer3sec = "NA"
+
+        cmdupd = New OleDbCommand("update tbl_wlans set wlanstatus=?,radiopolicy=?,interfacegroup=?,mcastvlanfeature=?,broadcastssid=?,layer2security=?,macfiltering=?,wpapolicy=?,wpa2policy=?,wpa2encryption=?,authkeymgmt=?,pskformat=?,pskvalue=?,qosvalue=?,WMMpolicy=?,apcac=?,clientcac=?,maxallowclient=?,layer3security=?,radiusauthserv1=?,radiusauthserv2=?,radiusauthserv3=?,radiusaccserv1=?,radiusaccserv2=?,radiusaccserv3=?,ldapserv1=?,ldapserv2=?,ldapserv3=?,radiusauth=?,radiusacc=?,localeap=?,localeapprofname=?,sessiontimeout=? where wlanprofname=? and qid=?", con)
+        cmdupd.Parameters.AddWithValue("?", chkwlanstatus.Checked)
+        cmdupd.Parameters.AddWithValue("?", cboradiopolicy.Text)
+        cmdupd.Parameters.AddWithValue("?", cbointerfacegroup.Text)
+        cmdupd.Parameters.AddWithValue("?", chkvlanfeature.Checked)
+        cmdupd.Parameters.AddWithValue("?", chkbroadcastssid.Checked)
+        cmdupd.Parameters.AddWithValue("?", cbolayer2security.Text)
+        cmdupd.Parameters.AddWithValue("?", chkmacfiltering.Checked)
+        cmdupd.Parameters.AddWithValue("?", chkwpapolicy.Checked)
+        cmdupd.Parameters.AddWithValue("?", chkwpa2policy.Checked)
+        cmdupd.Parameters.AddWithValue("?", strauthcypher)
+        cmdupd.Parameters.AddWithValue("?", cboauthkeymgmt.Text)
+        cmdupd.Parameters.AddWithValue("?", cbopskformat.Text)
+        cmdupd.Parameters.AddWithValue("?", txtpskformat.Text)
+        cmdupd.Parameters.AddWithValue("?", cboqos.Text)
+        cmdupd.Parameters.AddWithValue("?", cbowmmpolicy.Text)
+        cmdupd.Parameters.AddWithValue("?", chkapcac.Checked)
+        cmdupd.Parameters.AddWithValue("?", chkclientcac.Checked)
+        cmdupd.Parameters.AddWithValue("?", Val(txtwlanmaxallowedclients.Text))
+        cmdupd.Parameters.AddWithValue("?", cbolayer3sec.Text)
+        cmdupd.Parameters.AddWithValue("?", cboradiusauthserv1.Text)
+        cmdupd.Parameters.AddWithValue("?", cboradiusauthserv2.Text)
+        cmdupd.Parameters.AddWithValue("?", cboradiusauthserv3.Text)
+        cmdupd.Parameters.AddWithValue("?", cboradiusaccserv1.Text)
+        cmdupd.Parameters.AddWithValue("?", cboradiusaccserv2.Text)
+        cmdupd.Parameters.AddWithValue("?", cboradiusaccserv3.Text)
+        cmdupd.Parameters.AddWithValue("?", cboldapserv1.Text)
+        cmdupd.Parameters.AddWithValue("?", cboldapserv2.Text)
+        cmdupd.Parameters.AddWithValue("?", cboldapserv3.Text)
+        cmdupd.Parameters.AddWithValue("?", chkradiusauthserver.Checked)
+        cmdupd.Parameters.AddWithValue("?", chkradiusaccserver.Checked)
+        cmdupd.Parameters.AddWithValue("?", chklocaleap.Checked)
+        cmdupd.Parameters.AddWithValue("?", " " & strlayer3sec)
+        cmdupd.Parameters.AddWithValue("?", Val(txtwlanensessiontimeout.Text))
+        cmdupd.Parameters.AddWithValue("?", lblwlanprofname.Text)
+        cmdupd.Parameters.AddWithValue("?", gcurqid)
+        cmdupd.ExecuteNonQuery()
+
+        cmdupd = New OleDbCommand("update tbl_layer3sec set layer3sec=?,webpolicy=?,layer3authentication=?,layer3passthrough=?,layer3condwebrequest=?,layer3splashwebrequest=?,preauthacl=?,overrideglobalconfig=? where wlanprofname=? and qid=?", con)
+        cmdupd.Parameters.AddWithValue("?", cbolayer3sec.Text)
+        cmdupd.Parameters.AddWithValue("?", chkwebpolicy.Checked)
+        cmdupd.Parameters.AddWithValue("?", rdolayer3authentication.Checked)
+        cmdupd.Parameters.AddWithValue("?", rdolayer3passthrough.Checked)
+        cmdupd.Parameters.AddWithValue("?", rdoconditionalwebreq.Checked)
+        cmdupd.Parameters.AddWithValue("?", rdosplashwebreq.Checked)
+        cmdupd.Parameters.AddWithValue("?", cbopreauthacl.Text)
+        cmdupd.Parameters.AddWithValue("?", chkoverrideglobalconfig.Checked)
+        cmdupd.Parameters.AddWithValue("?", lblwlanprofname.Text)
+        cmdupd.Parameters.AddWithValue("?", gcurqid)
+        cmdupd.ExecuteNonQuery()
+    End Sub
+    Private Sub butwlansback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butwlansback.Click
+        Call proctodosplay_wlans()
     End Sub
 End Class
