@@ -595,6 +595,21 @@ Partial Public Class frmwirelesssimulator
         cmdupd.Parameters.AddWithValue("?", gcurqid)
         cmdupd.ExecuteNonQuery()
     End Sub
+    ''' <summary>
+    ''' The PSK format and key, which the WLANs screen hides, are asked for when PSK is the key
+    ''' management.
+    ''' </summary>
+    Private Sub cboauthkeymgmt_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboauthkeymgmt.SelectedIndexChanged
+        If cboauthkeymgmt.Text = "PSK" Then
+            lblpskformat.Visible = True
+            cbopskformat.Visible = True
+            txtpskformat.Visible = True
+        Else
+            lblpskformat.Visible = False
+            cbopskformat.Visible = False
+            txtpskformat.Visible = False
+        End If
+    End Sub
     Private Sub butwlansback_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butwlansback.Click
         Call proctodosplay_wlans()
     End Sub

@@ -30,7 +30,11 @@ Public Class WlanTests
         Assert.Equal(1L, Scalar("select count(*) from tbl_layer3sec where wlanprofname='Staff' and qid=2"))
 
         frm.chkwlanstatus.Checked = True
-        frm.cboauthkeymgmt.Text = "PSK"
+        frm.tabwlan.SelectedTab = frm.TabPage2
+        frm.tabwlansecurity.SelectedTab = frm.TabPage5
+        Assert.False(frm.txtpskformat.Visible)
+        frm.cboauthkeymgmt.SelectedItem = "PSK"
+        Assert.True(frm.txtpskformat.Visible)
         frm.txtpskformat.Text = "Cisco12345"
         frm.txtwlanmaxallowedclients.Text = "25"
         frm.chkwebpolicy.Checked = True
