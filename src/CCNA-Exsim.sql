@@ -142,6 +142,27 @@ CREATE TABLE tbl_ldap (
     serverstatus BOOLEAN
 );
 
+-- Local EAP profiles and local net users of a question, with the fields of their New screens.
+CREATE TABLE tbl_localeap (
+    id INTEGER PRIMARY KEY AUTOINCREMENT,
+    eapprofname TEXT COLLATE NOCASE,
+    leap BOOLEAN,
+    eapfast BOOLEAN,
+    eaptls BOOLEAN,
+    peap BOOLEAN,
+    qid INTEGER
+);
+
+CREATE TABLE tbl_localnetusers (
+    id INTEGER PRIMARY KEY AUTOINCREMENT,
+    netusername TEXT COLLATE NOCASE,
+    netpassword TEXT COLLATE NOCASE,
+    netwlanprofile TEXT COLLATE NOCASE,
+    netguestuser BOOLEAN,
+    netdescription TEXT COLLATE NOCASE,
+    qid INTEGER
+);
+
 -- One question for each kind of answer that Save & Exit builds, with its correct answer in the same format.
 INSERT INTO tbl_wirelesscontroller_qusans (qid, tblname, fieldtype, corans) VALUES
     (1, 'tbl_wlans', 'newwlan', 'Sales#SalesNet'),
@@ -183,3 +204,14 @@ INSERT INTO tbl_controller_interfacedetails (int_name, vlan_identifier, ip_add, 
 INSERT INTO tbl_radiusauthentication (serv_index, server_address, sharedsecretformat, sharedscrettext, keywrap, portnum,
     serverstatus, supportrfc, servertimeout, networkuser, management, ipsec, qid, userstatus, AnsCor) VALUES
     (1, '10.10.1.50', 'ASCII', 'Secret1', FALSE, 1812, TRUE, FALSE, 2, TRUE, TRUE, FALSE, 8, TRUE, FALSE);
+
+-- An accounting server (that table belongs to no question), and question 8's local EAP profiles and net users.
+INSERT INTO tbl_radiusaccounting (serv_index, server_address, sharedsecretformat, sharedscrettext, portnum, serverstatus,
+    servertimeout, networkuser, ipsec) VALUES
+    (1, '10.10.1.51', 'ASCII', 'Secret1', 1813, TRUE, 2, TRUE, FALSE);
+INSERT INTO tbl_localeap (eapprofname, leap, eapfast, eaptls, peap, qid) VALUES
+    ('Corp-EAP', FALSE, TRUE, FALSE, TRUE, 8),
+    ('Lab-EAP', TRUE, FALSE, TRUE, FALSE, 8);
+INSERT INTO tbl_localnetusers (netusername, netpassword, netwlanprofile, netguestuser, netdescription, qid) VALUES
+    ('jsmith', 'Staff123', 'Any WLAN', FALSE, 'Staff user', 8),
+    ('visitor1', 'Guest123', 'Guest', TRUE, 'Guest user', 8);

@@ -863,7 +863,6 @@ Partial Class frmwirelesssimulator
         Me.dgradiusacc.DefaultCellStyle = DataGridViewCellStyle5
         Me.dgradiusacc.Location = New System.Drawing.Point(476, 251)
         Me.dgradiusacc.Name = "dgradiusacc"
-        Me.dgradiusacc.ReadOnly = True
         Me.dgradiusacc.Size = New System.Drawing.Size(140, 60)
         Me.dgradiusacc.TabIndex = 32
         '
@@ -871,7 +870,6 @@ Partial Class frmwirelesssimulator
         '
         Me.DataGridViewCheckBoxColumn7.HeaderText = "Network User"
         Me.DataGridViewCheckBoxColumn7.Name = "DataGridViewCheckBoxColumn7"
-        Me.DataGridViewCheckBoxColumn7.ReadOnly = True
         Me.DataGridViewCheckBoxColumn7.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridViewCheckBoxColumn7.Width = 50
         '

@@ -399,7 +399,6 @@ Partial Public Class frmwirelesssimulator
         Me.dgradiusserver.DefaultCellStyle = DataGridViewCellStyle2
         Me.dgradiusserver.Location = New System.Drawing.Point(19, 191)
         Me.dgradiusserver.Name = "dgradiusserver"
-        Me.dgradiusserver.ReadOnly = True
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle3.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -413,13 +412,11 @@ Partial Public Class frmwirelesssimulator
         'DataGridViewCheckBoxColumn1
         Me.DataGridViewCheckBoxColumn1.HeaderText = "Network User"
         Me.DataGridViewCheckBoxColumn1.Name = "DataGridViewCheckBoxColumn1"
-        Me.DataGridViewCheckBoxColumn1.ReadOnly = True
         Me.DataGridViewCheckBoxColumn1.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         Me.DataGridViewCheckBoxColumn1.Width = 50
         'DataGridViewCheckBoxColumn2
         Me.DataGridViewCheckBoxColumn2.HeaderText = "Management"
         Me.DataGridViewCheckBoxColumn2.Name = "DataGridViewCheckBoxColumn2"
-        Me.DataGridViewCheckBoxColumn2.ReadOnly = True
         Me.DataGridViewCheckBoxColumn2.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
         'DataGridViewLinkColumn1
         Me.DataGridViewLinkColumn1.HeaderText = "Server Index"

@@ -106,7 +106,8 @@ Partial Public Class frmwirelesssimulator
     ''' </summary>
     Private ReadOnly strkepttables() As String = {"tbl_wirelesscontroller_qusans where qid=?", "tbl_wlans where qid=?",
         "tbl_layer3sec where qid=?", "tbl_qosprofile where qid=?", "tbl_controller_interfacedetails where qid=?",
-        "tbl_radiusauthentication where qid=?", "tbl_radiusaccounting", "tbl_ldap"}
+        "tbl_radiusauthentication where qid=?", "tbl_radiusaccounting", "tbl_ldap", "tbl_localeap where qid=?",
+        "tbl_localnetusers where qid=?"}
     Private ReadOnly lstkeptrows As New List(Of Object())
 
     ''' <summary>

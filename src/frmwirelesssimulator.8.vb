@@ -222,11 +222,11 @@ Partial Public Class frmwirelesssimulator
         Call procto_visible_radiuscontrols()
     End Sub
     ''' <summary>
-    ''' Unlike the server view, this skips the shared reset and hides a shorter panel list. The
-    ''' tacacs, time, serial port, media stream, syslog, SNMP, priority order and AP policy panels
-    ''' keep their current visibility.
+    ''' Like the server view, this starts from the shared reset, so no panel of an earlier screen
+    ''' stays over the accounting list.
     ''' </summary>
     Private Sub procto_enable_radius_serveracc_controls()
+        Call procto_vis_inviscontrols()
         panelradius.Visible = True
         panelradius.Location = New Point(3, 3)
         panelradius.Dock = DockStyle.Fill
