@@ -205,10 +205,14 @@ INSERT INTO tbl_radiusauthentication (serv_index, server_address, sharedsecretfo
     serverstatus, supportrfc, servertimeout, networkuser, management, ipsec, qid, userstatus, AnsCor) VALUES
     (1, '10.10.1.50', 'ASCII', 'Secret1', FALSE, 1812, TRUE, FALSE, 2, TRUE, TRUE, FALSE, 8, TRUE, FALSE);
 
--- An accounting server (that table belongs to no question), and question 8's local EAP profiles and net users.
+-- An accounting and an LDAP server (those tables belong to no question), and question 8's local EAP profiles
+-- and net users.
 INSERT INTO tbl_radiusaccounting (serv_index, server_address, sharedsecretformat, sharedscrettext, portnum, serverstatus,
     servertimeout, networkuser, ipsec) VALUES
     (1, '10.10.1.51', 'ASCII', 'Secret1', 1813, TRUE, 2, TRUE, FALSE);
+INSERT INTO tbl_ldap (serv_index, server_address, simple_bind, user_basedn, user_attribute, portnum, user_object_type,
+    servertimeout, serverstatus) VALUES
+    (1, '10.10.1.60', 'Anonymous', 'dcexample', 'uid', 389, 'Person', 2, TRUE);
 INSERT INTO tbl_localeap (eapprofname, leap, eapfast, eaptls, peap, qid) VALUES
     ('Corp-EAP', FALSE, TRUE, FALSE, TRUE, 8),
     ('Lab-EAP', TRUE, FALSE, TRUE, FALSE, 8);

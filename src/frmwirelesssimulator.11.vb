@@ -107,8 +107,8 @@ Partial Public Class frmwirelesssimulator
         butcommsettimezone.Text = "EditAll"
     End Sub
     ''' <summary>
-    ''' Anchor config and multicast messaging share panelsnmpsyssummary. Each screen sets the size
-    ''' and visibility of the controls the other one changes, so they work in either order.
+    ''' Anchor config and multicast messaging share panelsnmpsyssummary. Each screen sets the size,
+    ''' text and visibility of the controls the other one changes, so they work in either order.
     ''' </summary>
     Private Sub proctoenable_mobilityanchorconfig()
         procto_vis_inviscontrols()
@@ -122,8 +122,10 @@ Partial Public Class frmwirelesssimulator
         ' The 31-pixel boxes fit short keepalive numbers. The multicast screen widens
         ' txtsnmplocation back to 206 for an IP address.
         txtsnmpname.Size = New Size(31, 22)
+        txtsnmpname.Text = "3"
         lblsnmploc.Text = "Keepalive interval"
         txtsnmplocation.Size = New Size(31, 22)
+        txtsnmplocation.Text = "10"
 
         lblcontkeepaliveinterval.Visible = True
         ' The unit label sits at a fixed point beside the keepalive interval box.
@@ -135,6 +137,7 @@ Partial Public Class frmwirelesssimulator
         txtsnmpcontact.Visible = True
         txtsnmpcontact.Size = New Size(206, 22)
         txtsnmpcontact.Location = New Point(253, 139)
+        txtsnmpcontact.Text = "0"
         lblsnmpsysobjectid.Visible = False
         lblsnmpportnum.Visible = False
         lblsnmptrapportnum.Visible = False
@@ -162,6 +165,7 @@ Partial Public Class frmwirelesssimulator
         txtsnmpname.Visible = False
         lblsnmploc.Text = "Local group Multicast IP Address"
         txtsnmplocation.Size = New Size(206, 22)
+        txtsnmplocation.Text = "0.0.0.0"
         lblcontkeepaliveinterval.Visible = False
         lblsnmpcontact.Text = "Mobility Group" & vbCrLf & "-------------------------"
         lblsnmpsysdescription.Visible = False

@@ -80,13 +80,16 @@ Partial Public Class frmwirelesssimulator
         lblsnmpname.Text = "Name"
         txtsnmpname.Visible = True
         txtsnmpname.Size = New Size(206, 22)
+        txtsnmpname.Text = "Cisco_37"
         lblsnmploc.Text = "Location"
         txtsnmplocation.Size = New Size(206, 22)
+        txtsnmplocation.Text = ""
         lblcontkeepaliveinterval.Visible = False
         lblsnmpcontact.Text = "Contact"
         txtsnmpcontact.Visible = True
         txtsnmpcontact.Size = New Size(206, 22)
         txtsnmpcontact.Location = New Point(253, 113)
+        txtsnmpcontact.Text = ""
         lblsnmpsysdescription.Visible = True
         lblsnmpsysdescription.Text = "System Description                                    Cisco Controller"
         lblsnmpsysobjectid.Visible = True

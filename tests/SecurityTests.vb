@@ -74,7 +74,6 @@ Public Class SecurityTests
     <Fact>
     Sub ServerListsShowTheirServersFromTheDatabase()
         Dim frm = Open("8")
-        Execute("insert into tbl_ldap(serv_index,server_address,portnum,serverstatus,simple_bind) values(1,'10.10.1.60',389,1,'Anonymous')")
         frm.butsecurity.PerformClick()
         ClickNode(frm, "AAA", "RADIUS", "Authentication")
         Assert.False(frm.panelradiusauthentication.Visible)

@@ -72,7 +72,7 @@ Public Class StartTests
         Assert.True(frm.IsDisposed)
         Assert.Equal(1L, Scalar("select count(*) from tbl_wlans where qid=3"))
         Assert.Equal(0L, Scalar("select wlanstatus+AnsCor from tbl_wlans where wlanprofname='Guest'"))
-        Assert.Equal(0L, Scalar("select count(*) from tbl_ldap"))
+        Assert.Equal("10.10.1.60", Scalar("select group_concat(server_address) from tbl_ldap"))
         Assert.Equal("", UserAnswer())
     End Sub
 
