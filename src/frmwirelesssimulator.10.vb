@@ -56,8 +56,12 @@ Partial Public Class frmwirelesssimulator
                 dgradiusserver.Rows(index).Cells(5).Value = keywrapstring
             End If
 
-            ' Column 6 always shows Enabled, whatever serverstatus is stored.
-            dgradiusserver.Rows(index).Cells(6).Value = "Enabled"
+            ' Column 6 shows the stored serverstatus.
+            If drradiusdetails("serverstatus") = True Then
+                dgradiusserver.Rows(index).Cells(6).Value = "Enabled"
+            Else
+                dgradiusserver.Rows(index).Cells(6).Value = "Disabled"
+            End If
 
             index = index + 1
         End While
@@ -457,10 +461,9 @@ Partial Public Class frmwirelesssimulator
                 procto_visible_radiusacccontrols()
             End If
         ElseIf strradiustext = "ldap" Then
+            ' The LDAP list holds nothing to save: update_ldap_details writes the Edit screen's
+            ' fields to the server in lblserverind, so it belongs to the Edit screen only.
             If lblradiusdescription.Text = "LDAP Servers" Then
-                If gblnuserres = False Then
-                    update_ldap_details()
-                End If
             ElseIf lblradiusdescription.Text = "LDAP Servers > New" Then
                 If gblnuserres = False Then
                     Dim existserverind As Boolean
