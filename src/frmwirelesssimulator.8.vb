@@ -59,6 +59,10 @@ Partial Public Class frmwirelesssimulator
         panellocaleap.Visible = True
         lbleapprofname.Visible = False
         txteapprofname.Visible = False
+        ' The New and Edit screens hide the list and change the caption; the list puts them back.
+        lbllocaleap.Text = "Local EAP Profiles"
+        dglocaleap.Visible = True
+        butlocaleapnew.Visible = True
         panellocaleap.Dock = DockStyle.Fill
         panellocaleap.Location = New Point(3, 3)
         Call fetch_localeapdetails1()
@@ -67,6 +71,9 @@ Partial Public Class frmwirelesssimulator
         Call procto_vis_inviscontrols()
         ' Only the list panel is shown; the inner panel panellocalnetusers1 stays hidden.
         panellocalnetusers1.Visible = False
+        lbllocalnetusers.Text = "Local Net Users"
+        dglocalnetusers.Visible = True
+        butlocnetusernew.Visible = True
         panellocalnetusers.Visible = True
         panellocalnetusers.Dock = DockStyle.Fill
         panellocalnetusers.Location = New Point(3, 3)
