@@ -3,111 +3,41 @@ Partial Public Class frmwirelesssimulator
 
     ''' <summary>
     ''' The Monitor, Controller and Wireless list screens share panelmonitor with the controller
-    ''' statistics and media streams screens of frmwirelesssimulator.11.vb. Each one sets the
-    ''' visibility of all seven controls, the font of lblmonitortext2 and the caption and size of
-    ''' butaddgroup, so the screens work in any order. The tables are fixed text in Courier New so
-    ''' the space-padded columns line up with the dashed rule.
+    ''' statistics and media streams screens of frmwirelesssimulator.11.vb. Each one calls
+    ''' procto_showlist_inmonitorpanel, which sets the visibility of all seven controls, the font of
+    ''' lblmonitortext2 and the caption and size of butaddgroup, so the screens work in any order.
+    ''' The tables are fixed text in Courier New so the space-padded columns line up with the
+    ''' dashed rule.
     ''' </summary>
     Private Sub proctoenable_cdpneighbors()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "CDP > Interface Neighbors"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 1 - 1 of 1"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Local Interface   Neighbor Name   Neighbor Address   Neighbor Port   Capability   Platform" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("CDP > Interface Neighbors", _
+            "Local Interface   Neighbor Name   Neighbor Address   Neighbor Port   Capability   Platform" & vbCrLf & _
             "------------------------------------------------------------------------------------------" & vbCrLf & _
-            "1                 Switch1         192.168.1.2        Gi0/1           S I          WS-C3560"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
+            "1                 Switch1         192.168.1.2        Gi0/1           S I          WS-C3560", "", "Entries 1 - 1 of 1")
     End Sub
     Private Sub proctoenable_apneighbors()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "CDP > AP Neighbors"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 1 - 1 of 1"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "AP Name   AP IP          Neighbor Name   Neighbor IP   Neighbor Port" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("CDP > AP Neighbors", _
+            "AP Name   AP IP          Neighbor Name   Neighbor IP   Neighbor Port" & vbCrLf & _
             "--------------------------------------------------------------------" & vbCrLf & _
-            "AP1       192.168.1.50   Switch1         192.168.1.2   Gi0/2"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
+            "AP1       192.168.1.50   Switch1         192.168.1.2   Gi0/2", "", "Entries 1 - 1 of 1")
     End Sub
     Private Sub proctoenable_trafficmetrics()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "CDP > Traffic Metrics"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Name         Packets In   Packets Out   Checksum Errors   No Memory   Invalid Packets" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("CDP > Traffic Metrics", _
+            "Name         Packets In   Packets Out   Checksum Errors   No Memory   Invalid Packets" & vbCrLf & _
             "-------------------------------------------------------------------------------------" & vbCrLf & _
             "Controller   118          120           0                 0           0" & vbCrLf & _
-            "AP1          56           58            0                 0           0"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
+            "AP1          56           58            0                 0           0", "")
     End Sub
     Private Sub proctoenable_monitorclients()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Clients"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 0 - 0 of 0"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
         ' No client is associated, so only the header and its rule are shown.
-        lblmonitortext2.Text = "Client MAC Addr   AP Name   WLAN Profile   WLAN SSID   Protocol   Status   Auth   Port" & vbCrLf & _
-            "--------------------------------------------------------------------------------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = True
-        lblmonitortext4.Text = "[Change Filter]"
-        lblmonitortext5.Visible = True
-        lblmonitortext5.Text = "[Clear Filter]"
-        butaddgroup.Visible = False
+        Call procto_showlist_inmonitorpanel("Clients", _
+            "Client MAC Addr   AP Name   WLAN Profile   WLAN SSID   Protocol   Status   Auth   Port" & vbCrLf & _
+            "--------------------------------------------------------------------------------------", "", "Entries 0 - 0 of 0", True)
     End Sub
     Private Sub proctoenable_monitormulticast()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Multicast Groups"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 0 - 0 of 0"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Group Address   Vlan   MGID" & vbCrLf & _
-            "---------------------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
+        Call procto_showlist_inmonitorpanel("Multicast Groups", _
+            "Group Address   Vlan   MGID" & vbCrLf & _
+            "---------------------------", "", "Entries 0 - 0 of 0")
     End Sub
     ''' <summary>
     ''' "a" shows the 802.11a/n interferers and "g" the 802.11b/g/n ones, under the same header.
@@ -115,52 +45,25 @@ Partial Public Class frmwirelesssimulator
     Private Sub proctoenable_interferencedevices(ByVal strtext As String)
         Dim strheader As String = "AP Name   Interferer Type   Affected Channel   Severity   Duty Cycle(%)   RSSI" & vbCrLf & _
             "------------------------------------------------------------------------------"
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 1 - 1 of 1"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
         If strtext = "a" Then
-            lblmonitortext.Text = "802.11a/n > Interference Devices"
-            lblmonitortext2.Text = strheader & vbCrLf & "AP1       Video Camera      36                 8          12              -74"
+            Call procto_showlist_inmonitorpanel("802.11a/n > Interference Devices", _
+                strheader & vbCrLf & "AP1       Video Camera      36                 8          12              -74", "", "Entries 1 - 1 of 1")
         ElseIf strtext = "g" Then
-            lblmonitortext.Text = "802.11b/g/n > Interference Devices"
-            lblmonitortext2.Text = strheader & vbCrLf & "AP1       Microwave Oven    6                  21         45              -62"
+            Call procto_showlist_inmonitorpanel("802.11b/g/n > Interference Devices", _
+                strheader & vbCrLf & "AP1       Microwave Oven    6                  21         45              -62", "", "Entries 1 - 1 of 1")
         End If
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
     End Sub
     Private Sub proctoenable_airqualityreport(ByVal strtext As String)
         Dim strheader As String = "AP Name   Channel Number   Minimum AQ   Average AQ   Interferer   DFS" & vbCrLf & _
             "---------------------------------------------------------------------"
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
         ' DFS applies to the 5 GHz channels only, so the 802.11b/g/n row shows N/A.
         If strtext = "a" Then
-            lblmonitortext.Text = "802.11a/n > Air Quality Report"
-            lblmonitortext2.Text = strheader & vbCrLf & "AP1       36               95           98           1            No"
+            Call procto_showlist_inmonitorpanel("802.11a/n > Air Quality Report", _
+                strheader & vbCrLf & "AP1       36               95           98           1            No", "")
         ElseIf strtext = "g" Then
-            lblmonitortext.Text = "802.11b/g/n > Air Quality Report"
-            lblmonitortext2.Text = strheader & vbCrLf & "AP1       6                76           89           1            N/A"
+            Call procto_showlist_inmonitorpanel("802.11b/g/n > Air Quality Report", _
+                strheader & vbCrLf & "AP1       6                76           89           1            N/A", "")
         End If
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
     End Sub
     ''' <summary>
     ''' "f", "m" and "u" show the Friendly, Malicious and Unclassified rogue AP lists.
@@ -168,156 +71,54 @@ Partial Public Class frmwirelesssimulator
     Private Sub proctoenable_friendlyaps(ByVal strtext As String)
         Dim strheader As String = "MAC Address         SSID       # Detecting Radios   Number of Clients   Status" & vbCrLf & _
             "------------------------------------------------------------------------------"
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 1 - 1 of 1"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
         If strtext = "f" Then
-            lblmonitortext.Text = "Friendly Rogue APs"
-            lblmonitortext2.Text = strheader & vbCrLf & "00:14:f1:2a:3b:4c   Lab        1                    0                   Internal"
+            Call procto_showlist_inmonitorpanel("Friendly Rogue APs", _
+                strheader & vbCrLf & "00:14:f1:2a:3b:4c   Lab        1                    0                   Internal", "", "Entries 1 - 1 of 1", True)
         ElseIf strtext = "m" Then
-            lblmonitortext.Text = "Malicious Rogue APs"
-            lblmonitortext2.Text = strheader & vbCrLf & "00:1e:13:5d:6e:7f   FreeWiFi   2                    1                   Alert"
+            Call procto_showlist_inmonitorpanel("Malicious Rogue APs", _
+                strheader & vbCrLf & "00:1e:13:5d:6e:7f   FreeWiFi   2                    1                   Alert", "", "Entries 1 - 1 of 1", True)
         ElseIf strtext = "u" Then
-            lblmonitortext.Text = "Unclassified Rogue APs"
-            lblmonitortext2.Text = strheader & vbCrLf & "00:21:a0:11:22:33   linksys    1                    0                   Alert"
+            Call procto_showlist_inmonitorpanel("Unclassified Rogue APs", _
+                strheader & vbCrLf & "00:21:a0:11:22:33   linksys    1                    0                   Alert", "", "Entries 1 - 1 of 1", True)
         End If
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = True
-        lblmonitortext4.Text = "[Change Filter]"
-        lblmonitortext5.Visible = True
-        lblmonitortext5.Text = "[Clear Filter]"
-        butaddgroup.Visible = False
     End Sub
     Private Sub proctoenable_rogueclients()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Rogue Clients"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 1 - 1 of 1"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
         ' The client is the one seen on the malicious rogue AP of the Malicious APs list.
-        lblmonitortext2.Text = "MAC Address         AP MAC Address      SSID       # Detecting APs   Last Heard     Status" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("Rogue Clients", _
+            "MAC Address         AP MAC Address      SSID       # Detecting APs   Last Heard     Status" & vbCrLf & _
             "------------------------------------------------------------------------------------------" & vbCrLf & _
-            "00:1f:3c:44:55:66   00:1e:13:5d:6e:7f   FreeWiFi   1                 0 min 42 sec   Alert"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = True
-        lblmonitortext4.Text = "[Change Filter]"
-        lblmonitortext5.Visible = True
-        lblmonitortext5.Text = "[Clear Filter]"
-        butaddgroup.Visible = False
+            "00:1f:3c:44:55:66   00:1e:13:5d:6e:7f   FreeWiFi   1                 0 min 42 sec   Alert", "", "Entries 1 - 1 of 1", True)
     End Sub
     Private Sub proctoenable_adhocrogues()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Adhoc Rogues"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 1 - 1 of 1"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "MAC Address         BSSID               # Detecting Radios   Status" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("Adhoc Rogues", _
+            "MAC Address         BSSID               # Detecting Radios   Status" & vbCrLf & _
             "-------------------------------------------------------------------" & vbCrLf & _
-            "02:1a:2b:3c:4d:5e   02:1a:2b:3c:4d:5e   1                    Alert"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = True
-        lblmonitortext4.Text = "[Change Filter]"
-        lblmonitortext5.Visible = True
-        lblmonitortext5.Text = "[Clear Filter]"
-        butaddgroup.Visible = False
+            "02:1a:2b:3c:4d:5e   02:1a:2b:3c:4d:5e   1                    Alert", "", "Entries 1 - 1 of 1", True)
     End Sub
     Private Sub proctoenable_rogueapignorelist()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Rogue AP Ignore List"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 0 - 0 of 0"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "MAC Address" & vbCrLf & _
-            "-----------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
+        Call procto_showlist_inmonitorpanel("Rogue AP Ignore List", _
+            "MAC Address" & vbCrLf & _
+            "-----------------", "", "Entries 0 - 0 of 0")
     End Sub
     Private Sub proctoenable_apjoinstats()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "AP Join Stats"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 1 - 1 of 1"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "AP Name   Radio MAC           Ethernet MAC        Last Join Time     Status" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("AP Join Stats", _
+            "AP Name   Radio MAC           Ethernet MAC        Last Join Time     Status" & vbCrLf & _
             "---------------------------------------------------------------------------" & vbCrLf & _
-            "AP1       00:22:90:1a:2b:30   00:22:90:0f:1e:2d   0 day 0 hr 9 min   Joined"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = True
-        lblmonitortext4.Text = "[Change Filter]"
-        lblmonitortext5.Visible = True
-        lblmonitortext5.Text = "[Clear Filter]"
-        butaddgroup.Visible = True
-        butaddgroup.Text = "Clear Stats on All APs"
-        butaddgroup.Size = New Size(175, 29)
+            "AP1       00:22:90:1a:2b:30   00:22:90:0f:1e:2d   0 day 0 hr 9 min   Joined", "Clear Stats on All APs", "Entries 1 - 1 of 1", True, 175)
     End Sub
     Private Sub proctoenable_portstatistics()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Port Statistics"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Port No   Packets Received   Packets Sent   Receive Errors   Transmit Errors   Link Status" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("Port Statistics", _
+            "Port No   Packets Received   Packets Sent   Receive Errors   Transmit Errors   Link Status" & vbCrLf & _
             "------------------------------------------------------------------------------------------" & vbCrLf & _
             "1         6114               4256           0                0                 Link Up" & vbCrLf & _
-            "2         0                  0              0                0                 Link Down"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
+            "2         0                  0              0                0                 Link Down", "")
     End Sub
     ''' <summary>
     ''' Each name plus its padding comes to 39 characters, as on the Controller Statistics screen.
     ''' </summary>
     Private Sub proctoenable_mobilitystatistics()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Mobility Statistics"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Global Mobility Statistics" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("Mobility Statistics", _
+            "Global Mobility Statistics" & vbCrLf & _
             "--------------------------------------------------" & vbCrLf & _
             "Rx Errors                              0" & vbCrLf & _
             "Tx Errors                              0" & vbCrLf & _
@@ -332,57 +133,22 @@ Partial Public Class frmwirelesssimulator
             "Handoff Replies Received               0" & vbCrLf & _
             "Handoff as Local Received              0" & vbCrLf & _
             "Handoff as Foreign Received            0" & vbCrLf & _
-            "Handoff Denys Received                 0"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = True
-        butaddgroup.Text = "Clear Stats"
-        butaddgroup.Size = New Size(100, 29)
+            "Handoff Denys Received                 0", "Clear Stats", "", False, 100)
     End Sub
     Private Sub proctoenable_radiusservers()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "RADIUS Server Statistics"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Authentication Servers" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("RADIUS Server Statistics", _
+            "Authentication Servers" & vbCrLf & _
             "Server Index   Server Address   Port   Requests   Accepts   Rejects   Timeouts" & vbCrLf & _
             "------------------------------------------------------------------------------" & vbCrLf & vbCrLf & _
             "Accounting Servers" & vbCrLf & _
             "Server Index   Server Address   Port   Requests   Responses   Timeouts" & vbCrLf & _
-            "----------------------------------------------------------------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
+            "----------------------------------------------------------------------", "")
     End Sub
 
     Private Sub proctoenable_interfacegroups()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Interface Groups"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 0 - 0 of 0"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Interface Group Name   Description" & vbCrLf & _
-            "----------------------------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = True
-        butaddgroup.Text = "Add Group"
-        butaddgroup.Size = New Size(86, 29)
+        Call procto_showlist_inmonitorpanel("Interface Groups", _
+            "Interface Group Name   Description" & vbCrLf & _
+            "----------------------------------", "Add Group", "Entries 0 - 0 of 0")
     End Sub
     ''' <summary>
     ''' The Controller screens with check boxes and boxes reuse panelmanagment with the Telnet-SSH
@@ -453,82 +219,24 @@ Partial Public Class frmwirelesssimulator
         buttelnetsshapply.Text = "Apply"
     End Sub
     Private Sub proctoenable_dhcpscope()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "DHCP Scopes"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Scope Name   Address Pool   Lease Time   Status" & vbCrLf & _
-            "-----------------------------------------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = True
-        butaddgroup.Text = "New.."
-        butaddgroup.Size = New Size(86, 29)
+        Call procto_showlist_inmonitorpanel("DHCP Scopes", _
+            "Scope Name   Address Pool   Lease Time   Status" & vbCrLf & _
+            "-----------------------------------------------", "New..")
     End Sub
     Private Sub proctoenable_dhcpleases()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "DHCP Allocated Leases"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "MAC Address   IP Address   Lease Remaining" & vbCrLf & _
-            "------------------------------------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
+        Call procto_showlist_inmonitorpanel("DHCP Allocated Leases", _
+            "MAC Address   IP Address   Lease Remaining" & vbCrLf & _
+            "------------------------------------------", "")
     End Sub
     Private Sub proctoenable_ntpkeys()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "NTP Keys"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Key Index   Key Checksum   Key Format" & vbCrLf & _
-            "-------------------------------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = True
-        butaddgroup.Text = "New.."
-        butaddgroup.Size = New Size(86, 29)
+        Call procto_showlist_inmonitorpanel("NTP Keys", _
+            "Key Index   Key Checksum   Key Format" & vbCrLf & _
+            "-------------------------------------", "New..")
     End Sub
     Private Sub proctoenable_ntpserver()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "NTP Servers"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Server Index   Key Index   Server Address" & vbCrLf & _
-            "-----------------------------------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = True
-        butaddgroup.Text = "New.."
-        butaddgroup.Size = New Size(86, 29)
+        Call procto_showlist_inmonitorpanel("NTP Servers", _
+            "Server Index   Key Index   Server Address" & vbCrLf & _
+            "-----------------------------------------", "New..")
     End Sub
     Private Sub proctoenable_advanceddhcp()
         procto_vis_inviscontrols()
@@ -584,17 +292,8 @@ Partial Public Class frmwirelesssimulator
         buttelnetsshapply.Text = "Apply"
     End Sub
     Private Sub proctoenable_inventory()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Inventory"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Product Name                           Cisco Controller" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("Inventory", _
+            "Product Name                           Cisco Controller" & vbCrLf & _
             "--------------------------------------------------------------------" & vbCrLf & _
             "Software Version                       7.0" & vbCrLf & _
             "--------------------------------------------------------------------" & vbCrLf & _
@@ -604,95 +303,31 @@ Partial Public Class frmwirelesssimulator
             "--------------------------------------------------------------------" & vbCrLf & _
             "Number of Ports                        2" & vbCrLf & _
             "--------------------------------------------------------------------" & vbCrLf & _
-            "Power Supply                           Present, OK"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
+            "Power Supply                           Present, OK", "")
     End Sub
     Private Sub proctoenable_controllerports()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Ports"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Port No   Admin Status   Physical Mode   Physical Status   Link Status   Link Trap   POE" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("Ports", _
+            "Port No   Admin Status   Physical Mode   Physical Status   Link Status   Link Trap   POE" & vbCrLf & _
             "----------------------------------------------------------------------------------------" & vbCrLf & _
             "1         Enable         Auto            1000 Full         Link Up       Enable      N/A" & vbCrLf & _
-            "2         Enable         Auto            Auto              Link Down     Enable      N/A"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = False
+            "2         Enable         Auto            Auto              Link Down     Enable      N/A", "")
     End Sub
 
     Private Sub proctoenable_apgroups()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "AP Groups"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 1 - 1 of 1"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "AP Group Name   AP Group Description" & vbCrLf & _
+        Call procto_showlist_inmonitorpanel("AP Groups", _
+            "AP Group Name   AP Group Description" & vbCrLf & _
             "------------------------------------" & vbCrLf & _
-            "default-group"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = True
-        butaddgroup.Text = "Add Group"
-        butaddgroup.Size = New Size(86, 29)
+            "default-group", "Add Group", "Entries 1 - 1 of 1")
     End Sub
     Private Sub proctoenable_hreapgroups()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "HREAP Groups"
-        lblmonitortext1.Visible = True
-        lblmonitortext1.Text = "Entries 0 - 0 of 0"
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Group Name" & vbCrLf & _
-            "-----------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = True
-        butaddgroup.Text = "New.."
-        butaddgroup.Size = New Size(86, 29)
+        Call procto_showlist_inmonitorpanel("HREAP Groups", _
+            "Group Name" & vbCrLf & _
+            "-----------------", "New..", "Entries 0 - 0 of 0")
     End Sub
     Private Sub proctoenable_preferredcalls()
-        procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext.Text = "Preferred Calls"
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        lblmonitortext2.Text = "Call Index   Call Number" & vbCrLf & _
-            "------------------------"
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        butaddgroup.Visible = True
-        butaddgroup.Text = "Add Number"
-        butaddgroup.Size = New Size(100, 29)
+        Call procto_showlist_inmonitorpanel("Preferred Calls", _
+            "Call Index   Call Number" & vbCrLf & _
+            "------------------------", "Add Number", "", False, 100)
     End Sub
     ''' <summary>
     ''' Band Select and Load Balancing reuse panelsnmpsyssummary with the mobility screens of

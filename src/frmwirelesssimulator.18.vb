@@ -607,64 +607,35 @@ Partial Public Class frmwirelesssimulator
     ''' screens of 11.vb. "sensors", "shunned", "cacert" and "idcert" pick the variant.
     ''' </summary>
     Private Sub proctoenable_cids(ByVal strtext As String)
-        Call procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        butaddgroup.Visible = True
-        butaddgroup.Size = New Size(86, 29)
         If strtext = "sensors" Then
-            lblmonitortext.Text = "CIDs > Sensors"
-            lblmonitortext2.Text = "Index  Server Address   Port  Username  State    Query Interval  Last Query (count)" & vbCrLf & "-------------------------------------------------------------------------------------"
-            butaddgroup.Text = "New..."
+            Call procto_showlist_inmonitorpanel("CIDs > Sensors", _
+                "Index  Server Address   Port  Username  State    Query Interval  Last Query (count)" & vbCrLf & _
+                "-------------------------------------------------------------------------------------", "New...")
         ElseIf strtext = "shunned" Then
-            lblmonitortext.Text = "CIDs > Shunned Clients"
-            lblmonitortext2.Text = "IP Address       Last MAC Address    Expire    Sensor IP / Index" & vbCrLf & "------------------------------------------------------------------"
-            butaddgroup.Text = "Re-sync"
+            Call procto_showlist_inmonitorpanel("CIDs > Shunned Clients", _
+                "IP Address       Last MAC Address    Expire    Sensor IP / Index" & vbCrLf & _
+                "------------------------------------------------------------------", "Re-sync")
         ElseIf strtext = "cacert" Then
-            lblmonitortext.Text = "Vendor Certs > CA Certificate"
-            lblmonitortext2.Text = "CA Certificate Name     Issuer              Valid Until" & vbCrLf & "--------------------------------------------------------"
-            butaddgroup.Text = "Download"
+            Call procto_showlist_inmonitorpanel("Vendor Certs > CA Certificate", _
+                "CA Certificate Name     Issuer              Valid Until" & vbCrLf & _
+                "--------------------------------------------------------", "Download")
         ElseIf strtext = "idcert" Then
-            lblmonitortext.Text = "Vendor Certs > ID Certificate"
-            lblmonitortext2.Text = "ID Certificate Name     Subject             Valid Until" & vbCrLf & "--------------------------------------------------------"
-            butaddgroup.Text = "Download"
+            Call procto_showlist_inmonitorpanel("Vendor Certs > ID Certificate", _
+                "ID Certificate Name     Subject             Valid Until" & vbCrLf & _
+                "--------------------------------------------------------", "Download")
         End If
     End Sub
     ''' <summary>
     ''' "acl" shows the access control lists and "cacl" the CPU access control list.
     ''' </summary>
     Private Sub proctoenable_acls(ByVal strtext As String)
-        Call procto_vis_inviscontrols()
-        panelmonitor.Visible = True
-        panelmonitor.Dock = DockStyle.Fill
-        panelmonitor.Location = New Point(3, 3)
-        panelmonitor.AutoScroll = True
-        lblmonitortext.Visible = True
-        lblmonitortext1.Visible = False
-        lblmonitortext2.Visible = True
-        lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
-        lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
-        butaddgroup.Visible = True
-        butaddgroup.Size = New Size(86, 29)
         If strtext = "acl" Then
-            lblmonitortext.Text = "Access Control Lists"
-            lblmonitortext2.Text = "Enable Counters     Disabled" & vbCrLf & vbCrLf & "Name" & vbCrLf & "----------------------------------------"
-            butaddgroup.Text = "New..."
+            Call procto_showlist_inmonitorpanel("Access Control Lists", _
+                "Enable Counters     Disabled" & vbCrLf & vbCrLf & "Name" & vbCrLf & _
+                "----------------------------------------", "New...")
         ElseIf strtext = "cacl" Then
-            lblmonitortext.Text = "CPU Access Control Lists"
-            lblmonitortext2.Text = "Enable CPU ACL      Disabled" & vbCrLf & "ACL Name            none"
-            butaddgroup.Text = "Apply"
+            Call procto_showlist_inmonitorpanel("CPU Access Control Lists", _
+                "Enable CPU ACL      Disabled" & vbCrLf & "ACL Name            none", "Apply")
         End If
     End Sub
 

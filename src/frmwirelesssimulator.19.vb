@@ -170,11 +170,14 @@ Partial Public Class frmwirelesssimulator
             "-----------------------------------------------", "")
     End Sub
     ''' <summary>
-    ''' The list screens of Management show a title, one Courier New table in lblmonitortext2 and
-    ''' butaddgroup with strbutton as caption (hidden when it is empty). Every control of
-    ''' panelmonitor is set, because the Monitor screens change the same ones.
+    ''' The list screens on panelmonitor show a title, the "Entries ..." line strentries (hidden when
+    ''' it is empty), one Courier New table in lblmonitortext2, the filter links when blnfilter is
+    ''' True and butaddgroup with strbutton as caption and intbuttonwidth as width (hidden when
+    ''' strbutton is empty). Every control of panelmonitor is set, because the screens of
+    ''' Monitor, Controller, Wireless, Security and Management change the same ones.
     ''' </summary>
-    Private Sub procto_showlist_inmonitorpanel(ByVal strtitle As String, ByVal strlist As String, ByVal strbutton As String)
+    Private Sub procto_showlist_inmonitorpanel(ByVal strtitle As String, ByVal strlist As String, ByVal strbutton As String, _
+            Optional ByVal strentries As String = "", Optional ByVal blnfilter As Boolean = False, Optional ByVal intbuttonwidth As Integer = 86)
         procto_vis_inviscontrols()
         panelmonitor.Visible = True
         panelmonitor.Dock = DockStyle.Fill
@@ -182,19 +185,28 @@ Partial Public Class frmwirelesssimulator
         panelmonitor.AutoScroll = True
         lblmonitortext.Visible = True
         lblmonitortext.Text = strtitle
-        lblmonitortext1.Visible = False
+        If strentries = "" Then
+            lblmonitortext1.Visible = False
+        Else
+            lblmonitortext1.Visible = True
+            lblmonitortext1.Text = strentries
+        End If
         lblmonitortext2.Visible = True
         lblmonitortext2.Font = New Font("Courier New", 10, FontStyle.Regular)
         lblmonitortext2.Text = strlist
         lblmonitortext3.Visible = False
-        lblmonitortext4.Visible = False
-        lblmonitortext5.Visible = False
+        lblmonitortext4.Visible = blnfilter
+        lblmonitortext5.Visible = blnfilter
+        If blnfilter Then
+            lblmonitortext4.Text = "[Change Filter]"
+            lblmonitortext5.Text = "[Clear Filter]"
+        End If
         If strbutton = "" Then
             butaddgroup.Visible = False
         Else
             butaddgroup.Visible = True
             butaddgroup.Text = strbutton
-            butaddgroup.Size = New Size(86, 29)
+            butaddgroup.Size = New Size(intbuttonwidth, 29)
         End If
     End Sub
 
