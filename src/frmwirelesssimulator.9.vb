@@ -228,6 +228,7 @@ Partial Public Class frmwirelesssimulator
     ''' <summary>
     ''' Each server list gets "None" plus at most one server. Row 0 of a table goes to slot 1, row 1
     ''' to slot 2, row 2 to slot 3, and later rows are ignored. Column 2 holds the server text.
+    ''' The EAP profile list gets the question's local EAP profiles.
     ''' </summary>
     Private Sub fill_radiusserver_details()
         Dim i As Integer
@@ -299,6 +300,14 @@ Partial Public Class frmwirelesssimulator
                 cboldapserv3.Items.Add(strserver)
             End If
             i = i + 1
+        Loop
+        drserv.Close()
+        cboeapprofname.Items.Clear()
+        cmdserv = New OleDbCommand("select * from tbl_localeap where qid=?", con)
+        cmdserv.Parameters.AddWithValue("?", gcurqid)
+        drserv = cmdserv.ExecuteReader
+        Do While drserv.Read = True
+            cboeapprofname.Items.Add(drserv.Item("eapprofname"))
         Loop
         drserv.Close()
     End Sub

@@ -59,6 +59,20 @@ Public Class WlanTests
     End Sub
 
     <Fact>
+    Sub TheEapProfileListOffersTheQuestionsLocalEapProfilesAndApplyStoresTheChosenOne()
+        Dim frm = Open("8")
+        Execute("insert into tbl_localeap(eapprofname,leap,eapfast,eaptls,peap,qid) values('Other',0,0,0,0,7)")
+        CreateWlan(frm, "Campus", "CampusNet")
+        Execute("insert into tbl_localeap(eapprofname,leap,eapfast,eaptls,peap,qid) values('Guest-EAP',0,0,0,0,8)")
+        frm.butwlansapply.PerformClick()
+        Assert.Equal({"Corp-EAP", "Lab-EAP", "Guest-EAP"}, frm.cboeapprofname.Items.Cast(Of String).ToArray())
+        frm.chklocaleap.Checked = True
+        frm.cboeapprofname.SelectedItem = "Guest-EAP"
+        frm.butwlansapply.PerformClick()
+        Assert.Equal("1| Guest-EAP", Scalar("select localeap||'|'||localeapprofname from tbl_wlans where wlanprofname='Campus'"))
+    End Sub
+
+    <Fact>
     Sub EnableDisableAndRemoveActOnTheChosenRow()
         Dim frm = Open("3")
         frm.butwlans.PerformClick()
