@@ -128,15 +128,15 @@ Partial Public Class frmwirelesssimulator
         txtsnmplocation.Text = "10"
 
         lblcontkeepaliveinterval.Visible = True
-        ' The unit label sits at a fixed point beside the keepalive interval box.
-        lblcontkeepaliveinterval.Location = New Point(290, 87)
+        ' The unit label sits beside the keepalive interval box.
+        lblcontkeepaliveinterval.Location = New Point(txtsnmplocation.Right + 6, txtsnmplocation.Top + 7)
         ' The tunneling mode is fixed text padded with spaces, not an input.
         lblsnmpcontact.Text = "Symmetric Mobility Tunneling mode       Enabled"
         lblsnmpsysdescription.Visible = True
         lblsnmpsysdescription.Text = "DSCP value"
         txtsnmpcontact.Visible = True
         txtsnmpcontact.Size = New Size(206, 22)
-        txtsnmpcontact.Location = New Point(253, 139)
+        txtsnmpcontact.Location = New Point(txtsnmpname.Left, lblsnmpsysdescription.Top - 3)
         txtsnmpcontact.Text = "0"
         lblsnmpsysobjectid.Visible = False
         lblsnmpportnum.Visible = False

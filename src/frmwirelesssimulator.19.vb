@@ -88,7 +88,7 @@ Partial Public Class frmwirelesssimulator
         lblsnmpcontact.Text = "Contact"
         txtsnmpcontact.Visible = True
         txtsnmpcontact.Size = New Size(206, 22)
-        txtsnmpcontact.Location = New Point(253, 113)
+        txtsnmpcontact.Location = New Point(txtsnmpname.Left, lblsnmpcontact.Top - 3)
         txtsnmpcontact.Text = ""
         lblsnmpsysdescription.Visible = True
         lblsnmpsysdescription.Text = "System Description                                    Cisco Controller"

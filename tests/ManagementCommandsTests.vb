@@ -99,16 +99,26 @@ Public Class ManagementCommandsTests
         Assert.Equal("Monitor", frm.lbldisplay.Text)
     End Sub
 
+    ''' <summary>The boxes shown on the SNMP panel stand in one column, and no two shown controls overlap.</summary>
+    Private Shared Sub InLine(ByVal frm As frmwirelesssimulator)
+        Dim shown = frm.panelsnmpsyssummary.Controls.Cast(Of Control).Where(Function(c) c.Visible).ToList()
+        Assert.Equal(frm.txtsnmpname.Left, frm.txtsnmpcontact.Left)
+        For Each a In shown
+            Assert.Empty(shown.Where(Function(b) b IsNot a And b.Bounds.IntersectsWith(a.Bounds)).Select(Function(b) a.Name & "/" & b.Name))
+        Next
+    End Sub
+
     ''' <summary>The mobility screens of Controller reuse the SNMP and Set Time panels.</summary>
     <Fact>
     Sub SnmpGeneralAndSetTimeSetBackWhatTheMobilityScreensChange()
         Dim frm = Open("3")
         frm.butcontroller.PerformClick()
         ClickNode(frm, "Mobility Management", "Mobility Anchor config")
+        InLine(frm)
         frm.butmanagement.PerformClick()
         ClickNode(frm, "SNMP", "General")
         Assert.Equal("Name", frm.lblsnmpname.Text)
-        Assert.Equal(113, frm.txtsnmpcontact.Top)
+        InLine(frm)
         Assert.True(frm.cbosnmpv3mode.Visible)
         Assert.False(frm.lblcontkeepaliveinterval.Visible)
         frm.butcontroller.PerformClick()
