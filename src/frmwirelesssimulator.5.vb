@@ -12,21 +12,10 @@ Partial Public Class frmwirelesssimulator
                 Case 1
                     'window has been minimized
                 Case 2
-                    panelinterfaceedit.Width = panelcontroller.Width
-                    panelinterfaceedit.Height = panelcontroller.Height
-                    tabwlan.Width = panelwlannew.Width
-                    tabwlan.Height = panelwlannew.Height
-
-                    panelwlansadvanced.Dock = DockStyle.Fill
-
+                    Call procto_fit_editpanels()
                     'window has been maximized
                 Case 0
-                    panelinterfaceedit.Width = panelcontroller.Width
-                    panelinterfaceedit.Height = panelcontroller.Height
-                    tabwlan.Width = panelwlannew.Width
-                    tabwlan.Height = panelwlannew.Height
-
-                    panelwlansadvanced.Dock = DockStyle.Fill
+                    Call procto_fit_editpanels()
                     'window has been restored
             End Select
 
@@ -35,6 +24,22 @@ Partial Public Class frmwirelesssimulator
         ' Resize handling see the new sizes. Without this call the form would not process any
         ' message at all.
         MyBase.WndProc(m)
+    End Sub
+    ''' <summary>
+    ''' Mono does not pass the size message to WndProc, so a change of the window's size, other
+    ''' than minimizing, fits the panels here too. Sizes set while the form is built, before it
+    ''' has a window, are left alone, as WndProc gets no message then.
+    ''' </summary>
+    Private Sub frmwirelesssimulator_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        If IsHandleCreated And WindowState <> FormWindowState.Minimized Then Call procto_fit_editpanels()
+    End Sub
+    Private Sub procto_fit_editpanels()
+        panelinterfaceedit.Width = panelcontroller.Width
+        panelinterfaceedit.Height = panelcontroller.Height
+        tabwlan.Width = panelwlannew.Width
+        tabwlan.Height = panelwlannew.Height
+
+        panelwlansadvanced.Dock = DockStyle.Fill
     End Sub
 
     Private Sub butshowans_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butshowans.Click

@@ -126,6 +126,22 @@ Public Class InterfaceQosTests
         frm.butcancelandexit.PerformClick()
         Assert.Equal(0L, Scalar("select count(*) from tbl_qosprofile where qos_prottype<>'NA' or AnsCor"))
     End Sub
+
+    <Fact>
+    Sub TheInterfaceEditPanelAndTheWlanTabsFollowTheWindowsSize()
+        Dim frm = Open("7")
+        NewInterface(frm, "vlan20")
+        frm.butwlans.PerformClick()
+        frm.butgo.PerformClick()
+        frm.txtwlanprofname.Text = "Staff"
+        frm.butwlansapply.PerformClick()
+        For Each state In {FormWindowState.Normal, FormWindowState.Maximized, FormWindowState.Normal}
+            frm.WindowState = state
+            frm.Width = frm.Width + 40
+            Assert.Equal(frm.panelcontroller.Size, frm.panelinterfaceedit.Size)
+            Assert.Equal(frm.panelwlannew.Size, frm.tabwlan.Size)
+        Next
+    End Sub
 End Class
 
 ''' <summary>
