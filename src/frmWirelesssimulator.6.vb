@@ -127,12 +127,14 @@ Partial Public Class frmwirelesssimulator
 
     End Sub
     Private Sub adding_imageto_treeview()
+        ' The list is built once and kept for every later view switch.
+        If treDevices.ImageList IsNot Nothing Then Exit Sub
         Dim objimglistprofile As ImageList = New ImageList()
         ' The image order is fixed: 0 is a blank 1x1 bitmap, 1 the right arrow, 2 the down arrow.
         ' Nodes refer to these by index, so inserting an image shifts every index.
         objimglistprofile.Images.Add(New Bitmap(1, 1))
         ' Both pictures must sit beside the executable, since Image.FromFile throws if a file is
-        ' missing. A new ImageList is built on every view switch.
+        ' missing.
         objimglistprofile.Images.Add((Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "img_rightarrow.jpg"))))
         objimglistprofile.Images.Add((Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "img_downarrow.jpg"))))
         treDevices.ImageList = objimglistprofile
@@ -418,6 +420,7 @@ Partial Public Class frmwirelesssimulator
             Call display_layer3secdetails(strprofname)
 
         ElseIf rdr.HasRows = False Then
+            rdr.Close()
             Call display_wlan_details1()
         End If
 

@@ -341,7 +341,7 @@ Partial Public Class frmwirelesssimulator
             End If
         End If
 
-        If System.Text.RegularExpressions.Regex.IsMatch(txtservertimeout.Text, "[ ^ 0-9]") = False Then
+        If System.Text.RegularExpressions.Regex.IsMatch(txtservertimeout.Text, "^[0-9]+$") = False Then
             MsgBox("Server timeout invalid value,please specify a number")
             validate_radius_server_controls = False
             Exit Function

@@ -71,13 +71,13 @@ Partial Public Class frmwirelesssimulator
 
     Private Sub butcancelandexit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butcancelandexit.Click
         'used to close the simualtor without saving the answer,here procedure is called to delete all the questions with certaininerty and if user click somewhere else
-        If gblnuserres = True Then
+        If gblnuserres = True Or blnisfrunning = True Or blnflashcardopen = True Or blnrevcoransopen = True Then
             'do nothin
         Else
             procto_delete_wireless_details()
         End If
         ' Close raises FormClosing with UserClosing, so it can still be refused while another
-        ' window is open. By then the delete above has already run.
+        ' window is open. The delete above is skipped then, so the learner's work stays.
         Me.Close()
     End Sub
 

@@ -134,7 +134,7 @@ Partial Public Class frmwirelesssimulator
                         cmdins = New OleDbCommand("delete * from tbl_wlans where wlanprofname=? and qid=" & gcurqid, con)
                         cmdins.Parameters.AddWithValue("?", strdevicename)
                         cmdins.ExecuteNonQuery()
-                        dgwlans.Rows.Remove(dgwlans.CurrentRow)
+                        dgwlans.Rows.RemoveAt(i)
                     End If
                 End If
             End If

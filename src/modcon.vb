@@ -22,6 +22,7 @@ Module modcon
             con = New OleDb.OleDbConnection("provider=microsoft.jet.oledb.4.0;Data Source=" + gstrpath + "\CCNA-Exsim.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
             con.Open()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Public Function CheckValidate(ByVal strFindin As String) As Boolean

@@ -20,13 +20,18 @@ Module Simulator
         gblnuserres = False
         gblnusercorans = False
         File.Delete(DatabaseFile)
-        Dim app As New Global.dll_wirelesssimulator.My.MyApplication()
-        app.GetType().GetMethod("MyApplication_Startup", Flags).Invoke(app, New Object() {app,
-            New StartupEventArgs(New ReadOnlyCollection(Of String)(commandline.Split(" "c)))})
+        Start(commandline)
         Dim frm As New frmwirelesssimulator()
         frm.Show()
         Return frm
     End Function
+
+    ''' <summary>Runs the program's Startup handler on a command line.</summary>
+    Sub Start(ByVal commandline As String)
+        Dim app As New Global.dll_wirelesssimulator.My.MyApplication()
+        app.GetType().GetMethod("MyApplication_Startup", Flags).Invoke(app, New Object() {app,
+            New StartupEventArgs(New ReadOnlyCollection(Of String)(commandline.Split(" "c)))})
+    End Sub
 
     ReadOnly Property DatabaseFile As String
         Get

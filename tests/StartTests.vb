@@ -15,6 +15,14 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Sub ADatabaseThatCannotBeOpenedStopsTheStartWithItsOwnError()
+        IO.File.Delete(DatabaseFile)
+        IO.File.WriteAllText(DatabaseFile, "a damaged file")
+        Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Start("3"))
+        Assert.Contains("not a database", ex.InnerException.Message)
+    End Sub
+
+    <Fact>
     Sub WlansListsTheQuestionsWlansFromTheDatabase()
         Dim frm = Open("3")
         frm.butwlans.PerformClick()
