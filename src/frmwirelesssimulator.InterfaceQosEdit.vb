@@ -62,15 +62,15 @@ Partial Public Class frmwirelesssimulator
         validate_interface_controls = False
         If txtinteditvlanid.Text = "" Or txtinteditvlanid.Text Like "*[!0-9]*" Then
             MsgBox("VLAN identifier invalid value,please specify a number")
-        ElseIf CheckValidate(txtinteditipadd.Text) = False Then
+        ElseIf IsValidIpAddress(txtinteditipadd.Text) = False Then
             MsgBox("Please enter valid ip address")
-        ElseIf CheckValidate(txtinteditnetmask.Text) = False Then
+        ElseIf IsValidIpAddress(txtinteditnetmask.Text) = False Then
             MsgBox("Please enter valid netmask")
-        ElseIf CheckValidate(txtinteditgateway.Text) = False Then
+        ElseIf IsValidIpAddress(txtinteditgateway.Text) = False Then
             MsgBox("Please enter valid gateway")
-        ElseIf CheckValidate(txtprimarydhcpserver.Text) = False Then
+        ElseIf IsValidIpAddress(txtprimarydhcpserver.Text) = False Then
             MsgBox("Please enter valid primary dhcp server")
-        ElseIf CheckValidate(txtsecdhcpserver.Text) = False Then
+        ElseIf IsValidIpAddress(txtsecdhcpserver.Text) = False Then
             MsgBox("Please enter valid secondary dhcp server")
         Else
             validate_interface_controls = True

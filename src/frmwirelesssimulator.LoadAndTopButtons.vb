@@ -42,14 +42,14 @@ Partial Public Class frmwirelesssimulator
 
     End Sub
     Private Sub update_userans(ByVal strres As String)
-        Dim cmd1 As OleDbCommand
+        Dim cmd As OleDbCommand
         ' Updates every answer row for the current qid. When no row exists, nothing is written and
         ' no error is raised.
-        cmd1 = New OleDbCommand("update tbl_wirelesscontroller_qusans set userans=? where qid=" & gcurqid, con)
+        cmd = New OleDbCommand("update tbl_wirelesscontroller_qusans set userans=? where qid=" & gcurqid, con)
         ' OleDb binds ? placeholders by position, not by name, so the parameter order must match
         ' the order of ? in the SQL.
-        cmd1.Parameters.AddWithValue("@userans", strres)
-        cmd1.ExecuteNonQuery()
+        cmd.Parameters.AddWithValue("@userans", strres)
+        cmd.ExecuteNonQuery()
 
     End Sub
     Private Sub butsaveandexit_Click(sender As Object, e As EventArgs) Handles butsaveandexit.Click
@@ -93,12 +93,12 @@ Partial Public Class frmwirelesssimulator
         noderogues.ImageIndex = 1
         noderogues.SelectedImageIndex = 1
 
-        Dim nodauraps As TreeNode = nodeaccesspoints.Nodes.Add("Radios")
-        nodauraps.ImageIndex = 1
-        nodauraps.SelectedImageIndex = 1
+        Dim noderadios As TreeNode = nodeaccesspoints.Nodes.Add("Radios")
+        noderadios.ImageIndex = 1
+        noderadios.SelectedImageIndex = 1
 
-        nodauraps.Nodes.Add("802.11a/n")
-        nodauraps.Nodes.Add("802.11b/g/n")
+        noderadios.Nodes.Add("802.11a/n")
+        noderadios.Nodes.Add("802.11b/g/n")
         Dim nodecleanair1 As TreeNode = nodeciscocleanair.Nodes.Add("802.11a/n")
         nodecleanair1.ImageIndex = 1
         nodecleanair1.SelectedImageIndex = 1
@@ -129,15 +129,15 @@ Partial Public Class frmwirelesssimulator
     Private Sub adding_imageto_treeview()
         ' The list is built once and kept for every later view switch.
         If treDevices.ImageList IsNot Nothing Then Exit Sub
-        Dim objimglistprofile As ImageList = New ImageList()
+        Dim objimglist As ImageList = New ImageList()
         ' The image order is fixed: 0 is a blank 1x1 bitmap, 1 the right arrow, 2 the down arrow.
         ' Nodes refer to these by index, so inserting an image shifts every index.
-        objimglistprofile.Images.Add(New Bitmap(1, 1))
+        objimglist.Images.Add(New Bitmap(1, 1))
         ' Both pictures must sit beside the executable, since Image.FromFile throws if a file is
         ' missing.
-        objimglistprofile.Images.Add((Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "img_rightarrow.jpg"))))
-        objimglistprofile.Images.Add((Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "img_downarrow.jpg"))))
-        treDevices.ImageList = objimglistprofile
+        objimglist.Images.Add(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "img_rightarrow.jpg")))
+        objimglist.Images.Add(Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "img_downarrow.jpg")))
+        treDevices.ImageList = objimglist
         ' Nodes without their own index fall back to the blank bitmap, so only nodes that set
         ' index 1 show an arrow.
         treDevices.ImageIndex = 0
@@ -308,8 +308,8 @@ Partial Public Class frmwirelesssimulator
         nodewlans.ImageIndex = 1
         nodewlans.SelectedImageIndex = 1
 
-        Dim nodeallaps As TreeNode = nodewlans.Nodes.Add("WLANs")
-        Dim nodeaprpgroups As TreeNode = nodeadvanced.Nodes.Add("AP Groups")
+        Dim nodewlanslist As TreeNode = nodewlans.Nodes.Add("WLANs")
+        Dim nodeapgroups As TreeNode = nodeadvanced.Nodes.Add("AP Groups")
     End Sub
     Private Sub procto_sel_defcombotext()
 
@@ -362,7 +362,7 @@ Partial Public Class frmwirelesssimulator
         layer2security = ""
         dgwlans.Rows.Clear()
         ' Lists the learner's own saved WLAN rows for this question (AnsCor=No). When there are
-        ' none, display_wlan_details1 shows the rows marked as the correct answer instead.
+        ' none, display_wlan_corans_details shows the rows marked as the correct answer instead.
         cmd = New OleDbCommand("select * from tbl_wlans where qid=" & gcurqid & " and userstatus=yes and AnsCor=No", con)
         rdr = cmd.ExecuteReader
         If rdr.HasRows Then
@@ -421,7 +421,7 @@ Partial Public Class frmwirelesssimulator
 
         ElseIf rdr.HasRows = False Then
             rdr.Close()
-            Call display_wlan_details1()
+            Call display_wlan_corans_details()
         End If
 
     End Sub
@@ -486,7 +486,7 @@ Partial Public Class frmwirelesssimulator
     ''' Shows the WLAN rows stored as the correct answer. It is used when the learner has saved
     ''' none.
     ''' </summary>
-    Private Sub display_wlan_details1()
+    Private Sub display_wlan_corans_details()
         Dim cmd As OleDbCommand
         Dim rdr As OleDbDataReader
         Dim wlanid As Integer
@@ -642,11 +642,11 @@ Partial Public Class frmwirelesssimulator
         nodecdp.ImageIndex = 1
         nodecdp.SelectedImageIndex = 1
         nodecdp.Nodes.Add("Controller Configuration")
-        Dim nodetrpdp As TreeNode = treDevices.Nodes.Add("Advanced")
-        nodetrpdp.ImageIndex = 1
-        nodetrpdp.SelectedImageIndex = 1
-        nodetrpdp.Nodes.Add("DHCP")
-        nodetrpdp.Nodes.Add("Master Controller Mode")
+        Dim nodeadvanced As TreeNode = treDevices.Nodes.Add("Advanced")
+        nodeadvanced.ImageIndex = 1
+        nodeadvanced.SelectedImageIndex = 1
+        nodeadvanced.Nodes.Add("DHCP")
+        nodeadvanced.Nodes.Add("Master Controller Mode")
 
     End Sub
     Private Sub butwireless_Click(sender As Object, e As EventArgs) Handles butwireless.Click
@@ -689,12 +689,12 @@ Partial Public Class frmwirelesssimulator
         nodeaccesspoints.ImageIndex = 1
         nodeaccesspoints.SelectedImageIndex = 1
         nodeaccesspoints.Nodes.Add("All APs")
-        Dim nodenodecfradios As TreeNode = nodeaccesspoints.Nodes.Add("Radios")
-        nodenodecfradios.ImageIndex = 1
-        nodenodecfradios.SelectedImageIndex = 1
-        nodenodecfradios.Nodes.Add("802.11a/n")
-        nodenodecfradios.Nodes.Add("802.11b/g/n")
-        Dim nodeglobalcfg As TreeNode = nodenodecfradios.Nodes.Add("Global Configuration")
+        Dim noderadios As TreeNode = nodeaccesspoints.Nodes.Add("Radios")
+        noderadios.ImageIndex = 1
+        noderadios.SelectedImageIndex = 1
+        noderadios.Nodes.Add("802.11a/n")
+        noderadios.Nodes.Add("802.11b/g/n")
+        Dim nodeglobalcfg As TreeNode = noderadios.Nodes.Add("Global Configuration")
         nodeadvaced.ImageIndex = 1
         nodeadvaced.SelectedImageIndex = 1
         nodeadvaced.Nodes.Add("Load Balancing")

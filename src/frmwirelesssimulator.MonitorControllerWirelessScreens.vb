@@ -68,7 +68,7 @@ Partial Public Class frmwirelesssimulator
     ''' <summary>
     ''' "f", "m" and "u" show the Friendly, Malicious and Unclassified rogue AP lists.
     ''' </summary>
-    Private Sub proctoenable_friendlyaps(ByVal strtext As String)
+    Private Sub proctoenable_rogueaps(ByVal strtext As String)
         Dim strheader As String = "MAC Address         SSID       # Detecting Radios   Number of Clients   Status" & vbCrLf & _
             "------------------------------------------------------------------------------"
         If strtext = "f" Then

@@ -23,7 +23,6 @@ Partial Public Class frmwirelesssimulator
             Dim ipsec As Boolean
             Dim networkuser As Boolean
             Dim management As Boolean
-            Dim keywrapstring As String
             Dim serveraddress As String
 
             dgradiusserver.Rows.Add()
@@ -48,12 +47,10 @@ Partial Public Class frmwirelesssimulator
             ' The port column always shows 1812, whatever portnum is stored.
             dgradiusserver.Rows(index).Cells(4).Value = "1812"
             If ipsec = True Then
-                keywrapstring = "Enabled"
                 ' Column 5 is filled from the ipsec field as Enabled or Disabled.
-                dgradiusserver.Rows(index).Cells(5).Value = keywrapstring
+                dgradiusserver.Rows(index).Cells(5).Value = "Enabled"
             Else
-                keywrapstring = "Disabled"
-                dgradiusserver.Rows(index).Cells(5).Value = keywrapstring
+                dgradiusserver.Rows(index).Cells(5).Value = "Disabled"
             End If
 
             ' Column 6 shows the stored serverstatus.
@@ -79,15 +76,14 @@ Partial Public Class frmwirelesssimulator
         dgradiusacc.Rows.Clear()
         While (drradiusdetails.Read())
             Dim _serverind As Integer
-            Dim keywrap As Boolean
+            Dim ipsec As Boolean
             Dim networkuser As Boolean
-            Dim keywrapstring As String
             Dim serveraddress As String
             Dim serverstatus As Boolean
             dgradiusacc.Rows.Add()
             _serverind = drradiusdetails("serv_index")
-            ' The key wrap column (4) is taken from the ipsec field.
-            keywrap = drradiusdetails("ipsec")
+            ' The IPSec column (4) is taken from the ipsec field.
+            ipsec = drradiusdetails("ipsec")
             networkuser = drradiusdetails("networkuser")
             serveraddress = drradiusdetails("server_address")
             serverstatus = drradiusdetails("serverstatus")
@@ -101,12 +97,10 @@ Partial Public Class frmwirelesssimulator
             dgradiusacc.Rows(index).Cells(2).Value = serveraddress
             ' The port column always shows 1813, whatever portnum is stored.
             dgradiusacc.Rows(index).Cells(3).Value = "1813"
-            If keywrap = True Then
-                keywrapstring = "Enabled"
-                dgradiusacc.Rows(index).Cells(4).Value = keywrapstring
+            If ipsec = True Then
+                dgradiusacc.Rows(index).Cells(4).Value = "Enabled"
             Else
-                keywrapstring = "Disabled"
-                dgradiusacc.Rows(index).Cells(4).Value = keywrapstring
+                dgradiusacc.Rows(index).Cells(4).Value = "Disabled"
             End If
             If serverstatus = True Then
                 dgradiusacc.Rows(index).Cells(5).Value = "Enabled"
@@ -157,15 +151,15 @@ Partial Public Class frmwirelesssimulator
         ' three AddWithValue calls below must stay in the order server_address,
         ' sharedsecretformat, sharedscrettext. The Boolean values are joined into the SQL as the
         ' words True and False.
-        Dim cmdtoinsertnetworkaddress As OleDbCommand = New OleDbCommand("insert into tbl_radiusauthentication" _
+        Dim cmdtoinsertserver As OleDbCommand = New OleDbCommand("insert into tbl_radiusauthentication" _
         & "(serv_index,server_address,sharedsecretformat,sharedscrettext, keywrap,portnum,serverstatus,supportrfc,servertimeout,networkuser,Management,ipsec,qid,userstatus,AnsCor)" _
                 & " values (" & cboserverindex.Text & ",?,?,?," _
         & keywrap & "," & Val(txtportnum.Text) & "," & serverstatus & "," & rfcsupport & "," & Val(txtservertimeout.Text) & "," & networkuser _
         & "," & managementv & "," & ipsecv & "," & gcurqid & "," & True & "," & True & ")", con)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@server_address", txtserveripadd.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@sharedsecretformat", cbosharedsecretformat.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@sharedscrettext", txtsharedsecret.Text)
-        cmdtoinsertnetworkaddress.ExecuteNonQuery()
+        cmdtoinsertserver.Parameters.AddWithValue("@server_address", txtserveripadd.Text)
+        cmdtoinsertserver.Parameters.AddWithValue("@sharedsecretformat", cbosharedsecretformat.Text)
+        cmdtoinsertserver.Parameters.AddWithValue("@sharedscrettext", txtsharedsecret.Text)
+        cmdtoinsertserver.ExecuteNonQuery()
     End Sub
 
     Private Sub update_radiusserver_details()
@@ -214,14 +208,14 @@ Partial Public Class frmwirelesssimulator
             managementv = False
         End If
 
-        Dim cmdtoinsertnetworkaddress As OleDbCommand = New OleDbCommand("update tbl_radiusauthentication" _
+        Dim cmdtoupdateserver As OleDbCommand = New OleDbCommand("update tbl_radiusauthentication" _
         & " set sharedsecretformat=?,sharedscrettext=?,keywrap=" & keywrap & ",serverstatus=" & serverstatus & ",supportrfc=" _
         & rfcsupport & ",servertimeout=" & Val(txtservertimeout.Text) & ",networkuser=" & networkuser _
         & ",Management=" & managementv & ",ipsec=" & ipsecv _
         & " where serv_index=" & lblserverind.Text & " and qid=" & gcurqid & "", con)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@sharedsecretformat", cbosharedsecretformat.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@sharedscrettext", txtsharedsecret.Text)
-        cmdtoinsertnetworkaddress.ExecuteNonQuery()
+        cmdtoupdateserver.Parameters.AddWithValue("@sharedsecretformat", cbosharedsecretformat.Text)
+        cmdtoupdateserver.Parameters.AddWithValue("@sharedscrettext", txtsharedsecret.Text)
+        cmdtoupdateserver.ExecuteNonQuery()
 
     End Sub
 
@@ -267,15 +261,12 @@ Partial Public Class frmwirelesssimulator
     ''' </summary>
     Private Function validate_radius_server_controls() As Boolean
         validate_radius_server_controls = True
-        Dim existserverind As Integer
-        Dim serveripaddss As Boolean
         If txtserveripadd.Text = "" Then
             MsgBox("Please enter server ip address")
             validate_radius_server_controls = False
             Exit Function
         End If
-        serveripaddss = CheckValidate(txtserveripadd.Text)
-        If serveripaddss = False Then
+        If IsValidIpAddress(txtserveripadd.Text) = False Then
             MsgBox("Please enter valid ip address")
             validate_radius_server_controls = False
             Exit Function
@@ -294,16 +285,14 @@ Partial Public Class frmwirelesssimulator
                 validate_radius_server_controls = False
                 Exit Function
             End If
-            If IsAlphaNum1(txtsharedsecret.Text) = False Then
+            If IsAlphaNum(txtsharedsecret.Text) = False Then
                 MsgBox("Shared secret is alphanumeric")
                 validate_radius_server_controls = False
                 Exit Function
             End If
-            Dim tsharedsecret As String = txtsharedsecret.Text
-            Dim tconfirmsharedsecret As String = txtconfirmsharedsecret.Text
             ' Both values are upper-cased before comparing, so "Abc1" and "abc1" count as
             ' matching.
-            If UCase(tsharedsecret) <> UCase(tconfirmsharedsecret) Then
+            If UCase(txtsharedsecret.Text) <> UCase(txtconfirmsharedsecret.Text) Then
                 MsgBox("Shared secret doesn't match with confirm shared secret")
                 validate_radius_server_controls = False
                 Exit Function
@@ -324,17 +313,17 @@ Partial Public Class frmwirelesssimulator
                 validate_radius_server_controls = False
                 Exit Function
             End If
-            If IsAlphaNum1(txtsharedsecret.Text) = False Then
+            If IsAlphaNum(txtsharedsecret.Text) = False Then
                 MsgBox("User Base DN is alphanumeric")
                 validate_radius_server_controls = False
                 Exit Function
             End If
-            If IsAlphaNum1(txtconfirmsharedsecret.Text) = False Then
+            If IsAlphaNum(txtconfirmsharedsecret.Text) = False Then
                 MsgBox("User Attribute is alphanumeric")
                 validate_radius_server_controls = False
                 Exit Function
             End If
-            If IsAlphaNum1(txtuserobjecttype.Text) = False Then
+            If IsAlphaNum(txtuserobjecttype.Text) = False Then
                 MsgBox("User Object type is alphanumeric")
                 validate_radius_server_controls = False
                 Exit Function
@@ -348,8 +337,7 @@ Partial Public Class frmwirelesssimulator
         End If
         ' The duplicate address check runs only on the New screens. Edit screens skip it.
         If lblradiusdescription.Text = "LDAP Servers > New" Or lblradiusdescription.Text = "RADIUS Accounting Servers > New" Or lblradiusdescription.Text = "RADIUS Authentication Servers > New" Then
-            existserverind = check_radiusserveripaddress_exists()
-            If existserverind = True Then
+            If check_radiusserveripaddress_exists() = True Then
                 MsgBox("Server with same ip address already exists")
                 validate_radius_server_controls = False
                 Exit Function
@@ -364,15 +352,15 @@ Partial Public Class frmwirelesssimulator
     Private Function check_radiusserveripaddress_exists() As Boolean
         Dim cmdtoselectserverip As OleDbCommand
         Dim drserverip As OleDbDataReader
-        Dim lngradiustablename As String = ""
+        Dim strradiustablename As String = ""
         If strradiustext = "auth" Then
-            lngradiustablename = "tbl_radiusauthentication"
+            strradiustablename = "tbl_radiusauthentication"
         ElseIf strradiustext = "acc" Then
-            lngradiustablename = "tbl_radiusaccounting"
+            strradiustablename = "tbl_radiusaccounting"
         ElseIf strradiustext = "ldap" Then
-            lngradiustablename = "tbl_ldap"
+            strradiustablename = "tbl_ldap"
         End If
-        cmdtoselectserverip = New OleDbCommand("select * from " & lngradiustablename & " where server_address=?", con)
+        cmdtoselectserverip = New OleDbCommand("select * from " & strradiustablename & " where server_address=?", con)
         cmdtoselectserverip.Parameters.AddWithValue("@server_address", txtserveripadd.Text)
         drserverip = cmdtoselectserverip.ExecuteReader
         If drserverip.HasRows = True Then
@@ -390,11 +378,11 @@ Partial Public Class frmwirelesssimulator
     ''' result is True only when every character is an ASCII letter or digit. For example, "abc12"
     ''' gives True and "ab-1" gives False. Empty text has no such character and gives True.
     ''' </summary>
-    Private Function IsAlphaNum1(ByVal sString As String) As Boolean
+    Private Function IsAlphaNum(ByVal sString As String) As Boolean
         If Not sString Like "*[!0-9A-Za-z]*" Then
-            IsAlphaNum1 = True
+            IsAlphaNum = True
         Else
-            IsAlphaNum1 = False
+            IsAlphaNum = False
         End If
     End Function
 
@@ -414,9 +402,7 @@ Partial Public Class frmwirelesssimulator
                 'Radius server validations
             ElseIf lblradiusdescription.Text = "RADIUS Authentication Servers > New" Then
                 If gblnuserres = False Then
-                    Dim existserverind As Boolean
-                    existserverind = validate_radius_server_controls()
-                    If existserverind = False Then
+                    If validate_radius_server_controls() = False Then
                         Exit Sub
                     End If
                     insert_radiusserver_details()
@@ -424,9 +410,7 @@ Partial Public Class frmwirelesssimulator
                 procto_visible_radiuscontrols()
             ElseIf lblradiusdescription.Text = "RADIUS Authentication Servers > Edit" Then
                 If gblnuserres = False Then
-                    Dim existserverind As Boolean
-                    existserverind = validate_radius_server_controls()
-                    If existserverind = False Then
+                    If validate_radius_server_controls() = False Then
                         Exit Sub
                     End If
                     update_radiusserver_details()
@@ -441,9 +425,7 @@ Partial Public Class frmwirelesssimulator
                 'Radius server validations
             ElseIf lblradiusdescription.Text = "RADIUS Accounting Servers > New" Then
                 If gblnuserres = False Then
-                    Dim existserverind As Boolean
-                    existserverind = validate_radius_server_controls()
-                    If existserverind = False Then
+                    If validate_radius_server_controls() = False Then
                         Exit Sub
                     End If
                     insert_radiusaccserver_details()
@@ -451,9 +433,7 @@ Partial Public Class frmwirelesssimulator
                 procto_visible_radiusacccontrols()
             ElseIf lblradiusdescription.Text = "RADIUS Accounting Servers > Edit" Then
                 If gblnuserres = False Then
-                    Dim existserverind As Boolean
-                    existserverind = validate_radius_server_controls()
-                    If existserverind = False Then
+                    If validate_radius_server_controls() = False Then
                         Exit Sub
                     End If
                     update_radiusserver_accountingdetails()
@@ -466,9 +446,7 @@ Partial Public Class frmwirelesssimulator
             If lblradiusdescription.Text = "LDAP Servers" Then
             ElseIf lblradiusdescription.Text = "LDAP Servers > New" Then
                 If gblnuserres = False Then
-                    Dim existserverind As Boolean
-                    existserverind = validate_radius_server_controls()
-                    If existserverind = False Then
+                    If validate_radius_server_controls() = False Then
                         Exit Sub
                     End If
                     insert_ldap_details()
@@ -476,9 +454,7 @@ Partial Public Class frmwirelesssimulator
                 proctovisiblecontrolsfor_ldap()
             ElseIf lblradiusdescription.Text = "LDAP Servers > Edit" Then
                 If gblnuserres = False Then
-                    Dim existserverind As Boolean
-                    existserverind = validate_radius_server_controls()
-                    If existserverind = False Then
+                    If validate_radius_server_controls() = False Then
                         Exit Sub
                     End If
                     update_ldap_details()
@@ -524,16 +500,16 @@ Partial Public Class frmwirelesssimulator
         ' In LDAP mode, cbosharedsecretformat feeds simple_bind, txtsharedsecret feeds user_basedn
         ' and txtconfirmsharedsecret feeds user_attribute. The ? order here must match the
         ' AddWithValue order below. The row is chosen by serv_index alone, with no qid filter.
-        Dim cmdtoinsertnetworkaddress As OleDbCommand = New OleDbCommand("update tbl_ldap" _
+        Dim cmdtoupdateserver As OleDbCommand = New OleDbCommand("update tbl_ldap" _
         & " set simple_bind=?,user_basedn=?,user_attribute=?,user_object_type=?" _
         & ",serverstatus=" _
         & serverstatus & ",servertimeout=" & Val(txtservertimeout.Text) & "" _
         & " where serv_index=" & lblserverind.Text & "", con)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@simple_bind", cbosharedsecretformat.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_basedn", txtsharedsecret.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_attribute", txtconfirmsharedsecret.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_object_type", txtuserobjecttype.Text)
-        cmdtoinsertnetworkaddress.ExecuteNonQuery()
+        cmdtoupdateserver.Parameters.AddWithValue("@simple_bind", cbosharedsecretformat.Text)
+        cmdtoupdateserver.Parameters.AddWithValue("@user_basedn", txtsharedsecret.Text)
+        cmdtoupdateserver.Parameters.AddWithValue("@user_attribute", txtconfirmsharedsecret.Text)
+        cmdtoupdateserver.Parameters.AddWithValue("@user_object_type", txtuserobjecttype.Text)
+        cmdtoupdateserver.ExecuteNonQuery()
 
     End Sub
 
@@ -544,12 +520,12 @@ Partial Public Class frmwirelesssimulator
         Else
             serverstatus = False
         End If
-        Dim cmdtoinsertnetworkaddress As OleDbCommand
+        Dim cmdtoinsertserver As OleDbCommand
         ' The four ? markers are bound in the order of the AddWithValue calls: server_address,
         ' simple_bind, user_basedn, user_attribute, then user_object_type after portnum.
         ' Reordering either side puts values in the wrong columns. Unlike the authentication
         ' insert, no qid or userstatus is written.
-        cmdtoinsertnetworkaddress = New OleDbCommand("insert into tbl_ldap" _
+        cmdtoinsertserver = New OleDbCommand("insert into tbl_ldap" _
               & "(serv_index,server_address,simple_bind,user_basedn,user_attribute,portnum,user_object_type,servertimeout,serverstatus)" _
               & " values (" & cboserverindex.Text _
               & ",?,?" _
@@ -557,12 +533,12 @@ Partial Public Class frmwirelesssimulator
               & "," & Val(txtportnum.Text) & ",?" _
               & "," & Val(txtservertimeout.Text) & "," _
               & serverstatus & ")", con)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@server_address", txtserveripadd.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@simple_bind", cbosharedsecretformat.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_basedn", txtsharedsecret.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_attribute", txtconfirmsharedsecret.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@user_object_type", txtuserobjecttype.Text)
-        cmdtoinsertnetworkaddress.ExecuteNonQuery()
+        cmdtoinsertserver.Parameters.AddWithValue("@server_address", txtserveripadd.Text)
+        cmdtoinsertserver.Parameters.AddWithValue("@simple_bind", cbosharedsecretformat.Text)
+        cmdtoinsertserver.Parameters.AddWithValue("@user_basedn", txtsharedsecret.Text)
+        cmdtoinsertserver.Parameters.AddWithValue("@user_attribute", txtconfirmsharedsecret.Text)
+        cmdtoinsertserver.Parameters.AddWithValue("@user_object_type", txtuserobjecttype.Text)
+        cmdtoinsertserver.ExecuteNonQuery()
 
     End Sub
 
@@ -618,14 +594,13 @@ Partial Public Class frmwirelesssimulator
         While (drradiusdetails.Read())
 
             Dim _serverind As Integer
-            Dim keywrap As Boolean
+            Dim ipsec As Boolean
             Dim networkuser As Boolean
-            Dim keywrapstring As String
             Dim serveraddress As String
             Dim serverstatus As Boolean
             dgradiusacc.Rows.Add()
             _serverind = drradiusdetails("serv_index")
-            keywrap = drradiusdetails("ipsec")
+            ipsec = drradiusdetails("ipsec")
             networkuser = drradiusdetails("networkuser")
 
             serveraddress = drradiusdetails("server_address")
@@ -639,12 +614,10 @@ Partial Public Class frmwirelesssimulator
             dgradiusacc.Rows(index).Cells(1).Value = _serverind
             dgradiusacc.Rows(index).Cells(2).Value = serveraddress
             dgradiusacc.Rows(index).Cells(3).Value = "1813"
-            If keywrap = True Then
-                keywrapstring = "Enabled"
-                dgradiusacc.Rows(index).Cells(4).Value = keywrapstring
+            If ipsec = True Then
+                dgradiusacc.Rows(index).Cells(4).Value = "Enabled"
             Else
-                keywrapstring = "Disabled"
-                dgradiusacc.Rows(index).Cells(4).Value = keywrapstring
+                dgradiusacc.Rows(index).Cells(4).Value = "Disabled"
             End If
             If serverstatus = True Then
                 dgradiusacc.Rows(index).Cells(5).Value = "Enabled"

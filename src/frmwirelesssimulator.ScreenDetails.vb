@@ -65,7 +65,7 @@ Partial Public Class frmwirelesssimulator
         butlocaleapnew.Visible = True
         panellocaleap.Dock = DockStyle.Fill
         panellocaleap.Location = New Point(3, 3)
-        Call fetch_localeapdetails1()
+        Call fetch_localeapdetails()
     End Sub
     Private Sub proctofetch_localnetusers()
         Call procto_vis_inviscontrols()
@@ -392,7 +392,7 @@ Partial Public Class frmwirelesssimulator
 
     Private Sub display_controller_interface_details()
         Dim i As Integer
-        Dim strcmd As OleDbCommand
+        Dim cmd As OleDbCommand
         Dim reader As OleDbDataReader
         Dim strip As String = ""
         dgcontrollerinterface.Rows.Clear()
@@ -400,9 +400,9 @@ Partial Public Class frmwirelesssimulator
         ' OleDb binds "?" parameters by position, not by name, so only the order of AddWithValue
         ' calls matters. The query keeps only rows for the current gcurqid whose userstatus is
         ' true.
-        strcmd = New OleDbCommand("select * from tbl_controller_interfacedetails where qid=? and userstatus=yes", con)
-        strcmd.Parameters.AddWithValue("?", gcurqid)
-        reader = strcmd.ExecuteReader
+        cmd = New OleDbCommand("select * from tbl_controller_interfacedetails where qid=? and userstatus=yes", con)
+        cmd.Parameters.AddWithValue("?", gcurqid)
+        reader = cmd.ExecuteReader
         Do While reader.Read
             ' The grid was cleared before the loop, so i is always the index of the row just
             ' added.
@@ -441,11 +441,11 @@ Partial Public Class frmwirelesssimulator
     Private Sub procto_visinvisible_qoscontrols()
 
         Dim i As Integer
-        Dim strcmd As OleDbCommand
+        Dim cmd As OleDbCommand
         Dim reader As OleDbDataReader
         Dim strqosname As String = ""
-        Dim strqospriority As String = ""
-        Dim streceivertype As String = ""
+        Dim strqosprotocol As String = ""
+        Dim strqosdescription As String = ""
 
         Call procto_vis_inviscontrols()
         lblqosprofileedit.Text = "QoS Profiles"
@@ -468,24 +468,24 @@ Partial Public Class frmwirelesssimulator
 
         ' Fields are read by position (1 to 3) from select *, so this depends on the column order
         ' of tbl_qosprofile.
-        strcmd = New OleDb.OleDbCommand("select * from tbl_qosprofile where qid=? and userstatus=yes", con)
-        strcmd.Parameters.AddWithValue("?", gcurqid)
-        reader = strcmd.ExecuteReader
+        cmd = New OleDb.OleDbCommand("select * from tbl_qosprofile where qid=? and userstatus=yes", con)
+        cmd.Parameters.AddWithValue("?", gcurqid)
+        reader = cmd.ExecuteReader
 
         Do While reader.Read
             dgqosprofile.Rows.Add()
 
             strqosname = CStr(reader.Item(1))
-            streceivertype = CStr(reader.Item(2))
-            strqospriority = CStr(reader.Item(3))
-            If strqospriority = "NA" Then
-                strqospriority = "None"
+            strqosdescription = CStr(reader.Item(2))
+            strqosprotocol = CStr(reader.Item(3))
+            If strqosprotocol = "NA" Then
+                strqosprotocol = "None"
             End If
             dgqosprofile.Rows(i).Cells(0).Value = strqosname
-            dgqosprofile.Rows(i).Cells(1).Value = streceivertype
-            ' The priority is not displayed. It is kept in the cell's Tag, with "NA" stored as
+            dgqosprofile.Rows(i).Cells(1).Value = strqosdescription
+            ' The protocol is not displayed. It is kept in the cell's Tag, with "NA" stored as
             ' "None".
-            dgqosprofile.Rows(i).Cells(1).Tag = strqospriority
+            dgqosprofile.Rows(i).Cells(1).Tag = strqosprotocol
             i = i + 1
         Loop
         reader.Close()

@@ -196,19 +196,19 @@ Partial Public Class frmwirelesssimulator
         Else
             ipsecv = False
         End If
-        Dim cmdtoinsertnetworkaddress As OleDbCommand = New OleDbCommand("insert into tbl_radiusaccounting" _
+        Dim cmdtoinsertserver As OleDbCommand = New OleDbCommand("insert into tbl_radiusaccounting" _
             & "(serv_index,server_address,sharedsecretformat,sharedscrettext,portnum,serverstatus,servertimeout,networkuser,ipsec)" _
             & " values (?,?,?,?,?,?,?,?,?)", con)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@serv_index", Val(cboserverindex.Text))
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@server_address", txtserveripadd.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@sharedsecretformat", cbosharedsecretformat.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@sharedscrettext", txtsharedsecret.Text)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@portnum", Val(txtportnum.Text))
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@serverstatus", serverstatus)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@servertimeout", Val(txtservertimeout.Text))
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@networkuser", networkuser)
-        cmdtoinsertnetworkaddress.Parameters.AddWithValue("@ipsec", ipsecv)
-        cmdtoinsertnetworkaddress.ExecuteNonQuery()
+        cmdtoinsertserver.Parameters.AddWithValue("@serv_index", Val(cboserverindex.Text))
+        cmdtoinsertserver.Parameters.AddWithValue("@server_address", txtserveripadd.Text)
+        cmdtoinsertserver.Parameters.AddWithValue("@sharedsecretformat", cbosharedsecretformat.Text)
+        cmdtoinsertserver.Parameters.AddWithValue("@sharedscrettext", txtsharedsecret.Text)
+        cmdtoinsertserver.Parameters.AddWithValue("@portnum", Val(txtportnum.Text))
+        cmdtoinsertserver.Parameters.AddWithValue("@serverstatus", serverstatus)
+        cmdtoinsertserver.Parameters.AddWithValue("@servertimeout", Val(txtservertimeout.Text))
+        cmdtoinsertserver.Parameters.AddWithValue("@networkuser", networkuser)
+        cmdtoinsertserver.Parameters.AddWithValue("@ipsec", ipsecv)
+        cmdtoinsertserver.ExecuteNonQuery()
     End Sub
 
     ''' <summary>
@@ -245,14 +245,14 @@ Partial Public Class frmwirelesssimulator
         cmdtoupdateserver.ExecuteNonQuery()
     End Sub
 
-    Private Sub fetch_localeapdetails1()
+    Private Sub fetch_localeapdetails()
         Dim i As Integer
-        Dim strcmd As OleDbCommand
+        Dim cmd As OleDbCommand
         Dim reader As OleDbDataReader
         dglocaleap.Rows.Clear()
-        strcmd = New OleDbCommand("select * from tbl_localeap where qid=?", con)
-        strcmd.Parameters.AddWithValue("?", gcurqid)
-        reader = strcmd.ExecuteReader
+        cmd = New OleDbCommand("select * from tbl_localeap where qid=?", con)
+        cmd.Parameters.AddWithValue("?", gcurqid)
+        reader = cmd.ExecuteReader
         Do While reader.Read
             dglocaleap.Rows.Add()
             dglocaleap.Rows(i).Cells(0).Value = reader.Item("eapprofname")
@@ -266,12 +266,12 @@ Partial Public Class frmwirelesssimulator
     End Sub
     Private Sub fetch_localnetusersdetails()
         Dim i As Integer
-        Dim strcmd As OleDbCommand
+        Dim cmd As OleDbCommand
         Dim reader As OleDbDataReader
         dglocalnetusers.Rows.Clear()
-        strcmd = New OleDbCommand("select * from tbl_localnetusers where qid=?", con)
-        strcmd.Parameters.AddWithValue("?", gcurqid)
-        reader = strcmd.ExecuteReader
+        cmd = New OleDbCommand("select * from tbl_localnetusers where qid=?", con)
+        cmd.Parameters.AddWithValue("?", gcurqid)
+        reader = cmd.ExecuteReader
         Do While reader.Read
             dglocalnetusers.Rows.Add()
             dglocalnetusers.Rows(i).Cells(0).Value = reader.Item("netusername")

@@ -203,13 +203,13 @@ Partial Public Class frmwirelesssimulator
                 proctoenable_airqualityreport("g")
             Case strparentnode = "Rogues" And strclientnode = "Friendly APs"
                 'display friendly rogue APs
-                Call proctoenable_friendlyaps("f")
+                Call proctoenable_rogueaps("f")
             Case strparentnode = "Rogues" And strclientnode = "Malicious APs"
                 'display Malicious rogue APs
-                Call proctoenable_friendlyaps("m")
+                Call proctoenable_rogueaps("m")
             Case strparentnode = "Rogues" And strclientnode = "Unclassified APs"
                 'display Unclassified rogue APs
-                Call proctoenable_friendlyaps("u")
+                Call proctoenable_rogueaps("u")
             Case strparentnode = "Rogues" And strclientnode = "Rogue clients"
                 'display rogue clients
                 Call proctoenable_rogueclients()

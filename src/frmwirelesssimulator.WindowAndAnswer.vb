@@ -5,16 +5,16 @@ Partial Public Class frmwirelesssimulator
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         ' WParam holds the Win32 size type: 0 restored, 1 minimized, 2 maximized. Any other value
         ' is left alone.
-        If m.Msg = &H5 Then
-            'the 0x5 message is sent when the window size has changed
+        If m.Msg = WM_SIZE Then
+            'the WM_SIZE message is sent when the window size has changed
 
             Select Case m.WParam.ToInt64
-                Case 1
+                Case SIZE_MINIMIZED
                     'window has been minimized
-                Case 2
+                Case SIZE_MAXIMIZED
                     Call procto_fit_editpanels()
                     'window has been maximized
-                Case 0
+                Case SIZE_RESTORED
                     Call procto_fit_editpanels()
                     'window has been restored
             End Select
@@ -167,21 +167,21 @@ Partial Public Class frmwirelesssimulator
 
         ' Only the first row for gcurqid is read. With no row, tblname stays empty, no branch
         ' matches and no answer is written, not even UA.
-        Dim cmd2 As OleDbCommand = New OleDbCommand("select * from tbl_wirelesscontroller_qusans where qid=?", con)
-        cmd2.Parameters.AddWithValue("@qid", gcurqid)
-        Dim rd2 As OleDbDataReader
+        Dim cmd As OleDbCommand = New OleDbCommand("select * from tbl_wirelesscontroller_qusans where qid=?", con)
+        cmd.Parameters.AddWithValue("@qid", gcurqid)
+        Dim rd As OleDbDataReader
 
-        rd2 = cmd2.ExecuteReader
-        If rd2.HasRows = True Then 'if record is found
-            rd2.Read()
+        rd = cmd.ExecuteReader
+        If rd.HasRows = True Then 'if record is found
+            rd.Read()
             ' Both columns must be non-null, since converting DBNull to String throws
             ' InvalidCastException.
-            tblname = rd2("tblname")
-            fieldtype = rd2("fieldtype")
+            tblname = rd("tblname")
+            fieldtype = rd("fieldtype")
         End If
         ' The reader is closed before dispatch because each procedure opens its own reader on the
         ' same con.
-        rd2.Close()
+        rd.Close()
 
         If tblname = "tbl_wlans" Then
             ' Fieldtype only selects the wlan variant. The other tables ignore it.

@@ -7,14 +7,14 @@ Partial Public Class frmwirelesssimulator
     ''' selected grid row only, even if more rows are selected.
     ''' </summary>
     Private Sub butgo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butgo.Click
-        Dim cmdins As OleDbCommand
+        Dim cmd As OleDbCommand
         Dim i, idx As Integer
-        Dim gstrnceresauth As String = ""
-        Dim strdevicename As String = ""
-        Dim stripaddress As String = ""
-        Dim blnnceresauth As Boolean
-        Dim blnnceyesno As Boolean
-        blnnceyesno = True
+        Dim strusrans As String = ""
+        Dim strprofname As String = ""
+        Dim strssid As String = ""
+        Dim blnwlanstatus As Boolean
+        Dim blnanscor As Boolean
+        blnanscor = True
         ' Create New clears the name and SSID and lists only the WLAN IDs still free for this
         ' exercise.
         If cbowlans.Text = "Create New" Then
@@ -34,7 +34,7 @@ Partial Public Class frmwirelesssimulator
 
             fillwlanidcombobox()
             cbowlantype.SelectedIndex = 0
-            strtemptext = "n"
+            strwlanmode = "n"
         ElseIf cbowlans.Text = "Disable Selected" Then
             If dgwlans.Rows.Count = 0 Then
                 MsgBox("No WLAN entry")
@@ -54,15 +54,15 @@ Partial Public Class frmwirelesssimulator
 
                 If MsgBox("Are you sure want to disable selected wlan?", MsgBoxStyle.OkCancel, "Confirmation") = MsgBoxResult.Ok Then
                     dgwlans.Rows(i).Cells(4).Value = "Disabled"
-                    blnnceresauth = False
+                    blnwlanstatus = False
                     ' When gblnuserres is True, only the grid cell changes and tbl_wlans is not
                     ' written.
                     If gblnuserres = False Then
                         ' The Boolean is joined into the SQL as the word False, so only the
                         ' profile name takes a ? slot.
-                        cmdins = New OleDbCommand("update tbl_wlans set wlanstatus=" & blnnceresauth & " where wlanprofname=? and qid=" & gcurqid, con)
-                        cmdins.Parameters.AddWithValue("?", Convert.ToString(dgwlans.Rows(i).Cells(2).Value))
-                        cmdins.ExecuteNonQuery()
+                        cmd = New OleDbCommand("update tbl_wlans set wlanstatus=" & blnwlanstatus & " where wlanprofname=? and qid=" & gcurqid, con)
+                        cmd.Parameters.AddWithValue("?", Convert.ToString(dgwlans.Rows(i).Cells(2).Value))
+                        cmd.ExecuteNonQuery()
                     End If
                 End If
             End If
@@ -84,20 +84,20 @@ Partial Public Class frmwirelesssimulator
 
                 If MsgBox("Are you sure want to enable selected wlan?", MsgBoxStyle.OkCancel, "Confirmation") = MsgBoxResult.Ok Then
                     dgwlans.Rows(i).Cells(4).Value = "Enabled"
-                    strdevicename = dgwlans.Rows(i).Cells(2).Value
-                    stripaddress = dgwlans.Rows(i).Cells(3).Value
-                    strdevicename = Trim(strdevicename)
-                    stripaddress = Trim(stripaddress)
-                    blnnceresauth = True
+                    strprofname = dgwlans.Rows(i).Cells(2).Value
+                    strssid = dgwlans.Rows(i).Cells(3).Value
+                    strprofname = Trim(strprofname)
+                    strssid = Trim(strssid)
+                    blnwlanstatus = True
                     ' Answer string is name#cell3#True, e.g. "Guest#GuestNet#True" for profile
                     ' Guest with "GuestNet" in cell 3.
-                    gstrnceresauth = strdevicename & "#" & stripaddress & "#" & blnnceresauth
+                    strusrans = strprofname & "#" & strssid & "#" & blnwlanstatus
                     If gblnuserres = False Then
-                        Call update_userans(gstrnceresauth)
-                        ' blnnceyesno is always True here, so enabling also sets AnsCor to True.
-                        cmdins = New OleDbCommand("update tbl_wlans set wlanstatus=" & blnnceresauth & ",AnsCor=" & blnnceyesno & " where wlanprofname=? and qid=" & gcurqid, con)
-                        cmdins.Parameters.AddWithValue("?", Convert.ToString(dgwlans.Rows(i).Cells(2).Value))
-                        cmdins.ExecuteNonQuery()
+                        Call update_userans(strusrans)
+                        ' blnanscor is always True here, so enabling also sets AnsCor to True.
+                        cmd = New OleDbCommand("update tbl_wlans set wlanstatus=" & blnwlanstatus & ",AnsCor=" & blnanscor & " where wlanprofname=? and qid=" & gcurqid, con)
+                        cmd.Parameters.AddWithValue("?", Convert.ToString(dgwlans.Rows(i).Cells(2).Value))
+                        cmd.ExecuteNonQuery()
                     End If
                 End If
             End If
@@ -119,21 +119,21 @@ Partial Public Class frmwirelesssimulator
 
                 If MsgBox("Are you sure want to remove selected wlan?", MsgBoxStyle.OkCancel, "Confirmation") = MsgBoxResult.Ok Then
                     dgwlans.Rows(i).Cells(4).Value = "Enabled"
-                    blnnceresauth = True
-                    strdevicename = dgwlans.Rows(i).Cells(2).Value
-                    stripaddress = dgwlans.Rows(i).Cells(3).Value
-                    strdevicename = Trim(strdevicename)
-                    stripaddress = Trim(stripaddress)
+                    blnwlanstatus = True
+                    strprofname = dgwlans.Rows(i).Cells(2).Value
+                    strssid = dgwlans.Rows(i).Cells(3).Value
+                    strprofname = Trim(strprofname)
+                    strssid = Trim(strssid)
                     ' Removal uses the same layout with "remove" in the last field, e.g.
                     ' "Guest#GuestNet#remove".
-                    gstrnceresauth = strdevicename & "#" & stripaddress & "#remove"
+                    strusrans = strprofname & "#" & strssid & "#remove"
                     If gblnuserres = False Then
-                        Call update_userans(gstrnceresauth)
+                        Call update_userans(strusrans)
                         ' The row is matched by the trimmed profile name from cell 2 and the
                         ' current qid.
-                        cmdins = New OleDbCommand("delete * from tbl_wlans where wlanprofname=? and qid=" & gcurqid, con)
-                        cmdins.Parameters.AddWithValue("?", strdevicename)
-                        cmdins.ExecuteNonQuery()
+                        cmd = New OleDbCommand("delete * from tbl_wlans where wlanprofname=? and qid=" & gcurqid, con)
+                        cmd.Parameters.AddWithValue("?", strprofname)
+                        cmd.ExecuteNonQuery()
                         dgwlans.Rows.RemoveAt(i)
                     End If
                 End If
@@ -172,8 +172,8 @@ Partial Public Class frmwirelesssimulator
     ''' Applies update the stored row. Both paths then swap the entry fields for the settings tabs.
     ''' </summary>
     Private Sub butwlansapply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butwlansapply.Click
-        Dim strlblwlanprofname As String
-        If strtemptext = "n" Then ''===nothing but store configuration and turning into edit mode
+        Dim strssid As String
+        If strwlanmode = "n" Then ''===nothing but store configuration and turning into edit mode
             If gblnuserres = False Then
                 ' Failed validation leaves the form in entry mode, with no layout change.
                 If validate_wlanprofile() = False Then Exit Sub
@@ -181,15 +181,15 @@ Partial Public Class frmwirelesssimulator
             End If
             lblwlanprofname.Text = txtwlanprofname.Text
             lblwlantype1.Text = "WLAN"
-            strlblwlanprofname = txtwlanssid.Text
+            strssid = txtwlanssid.Text
             ' An empty SSID is shown as the profile name, the same fallback save_wlandetails
             ' stores.
-            If strlblwlanprofname = "" Then strlblwlanprofname = txtwlanprofname.Text
+            If strssid = "" Then strssid = txtwlanprofname.Text
             lblwlannew.Text = "WLANs  > Edit " & txtwlanprofname.Text
-            lblssid.Text = strlblwlanprofname
+            lblssid.Text = strssid
             chkwlanstatus.Checked = False
-            strtemptext = "e"
-        ElseIf strtemptext = "e" Then
+            strwlanmode = "e"
+        ElseIf strwlanmode = "e" Then
             If gblnuserres = False Then
                 Call update_wlans_details()
             End If
@@ -318,10 +318,10 @@ Partial Public Class frmwirelesssimulator
     Private Sub save_wlandetails()
         Dim strauthcypher As String = ""
         Dim strssid As String = txtwlanssid.Text
-        Dim strlayer3sec As String
+        Dim streapprofname As String
         Dim cmdinswlans As OleDbCommand
         Dim blnmcastvlanfeature As Boolean
-        Dim btnbroadcasssid As Boolean
+        Dim blnbroadcastssid As Boolean
         Dim blnapcac As Boolean
         Dim blnclientcac As Boolean
         Dim blnmacfilter As Boolean
@@ -338,9 +338,9 @@ Partial Public Class frmwirelesssimulator
             blnmcastvlanfeature = False
         End If
         If chkbroadcastssid.Checked = True Then
-            btnbroadcasssid = True
+            blnbroadcastssid = True
         Else
-            btnbroadcasssid = False
+            blnbroadcastssid = False
         End If
         If chkmacfiltering.Checked = True Then
             blnmacfilter = True
@@ -394,14 +394,14 @@ Partial Public Class frmwirelesssimulator
         Else
             blnlocaleap = False
         End If
-        strlayer3sec = cboeapprofname.Text
-        If strlayer3sec = "" Then strlayer3sec = "NA"
+        streapprofname = cboeapprofname.Text
+        If streapprofname = "" Then streapprofname = "NA"
 
         ' Booleans and numbers are joined into the SQL text as literals. Only the 24 ? slots are
         ' OLE DB parameters, and OLE DB binds them by position, so the AddWithValue calls below
         ' must follow the ? order exactly. Val turns non-numeric text into 0, e.g. "abc" gives 0
         ' and "12ab" gives 12. userstatus and Anscor are always stored as True.
-        cmdinswlans = New OleDbCommand("insert into tbl_wlans(wlantype,wlanprofname,wlanSSID,wlanid,radiopolicy,interfacegroup,mcastvlanfeature,broadcastssid,layer2security,macfiltering,wpapolicy,wpa2policy,wpa2encryption,authkeymgmt,pskformat,pskvalue,qosvalue,WMMpolicy,apcac,clientcac,maxallowclient,layer3security,radiusauthserv1,radiusauthserv2,radiusauthserv3,radiusaccserv1,radiusaccserv2,radiusaccserv3,ldapserv1,ldapserv2,ldapserv3,radiusauth,radiusacc,qid,userstatus,Anscor,localeap,localeapprofname,sessiontimeout) values(?,?,?,?,?,?," & blnmcastvlanfeature & "," & btnbroadcasssid & ",?," & blnmacfilter & "," & blnwpapolicy & "," & blnwpa2policy & ",?,?,?,?,?,?," & blnapcac & "," & blnclientcac & "," & Val(txtwlanmaxallowedclients.Text) & ",?,?,?,?,?,?,?,?,?,?," & blnradiusauthserver & "," & blnradiusaccserver & "," & gcurqid & "," & True & "," & True & "," & blnlocaleap & ",?," & Val(txtwlanensessiontimeout.Text) & ")", con)
+        cmdinswlans = New OleDbCommand("insert into tbl_wlans(wlantype,wlanprofname,wlanSSID,wlanid,radiopolicy,interfacegroup,mcastvlanfeature,broadcastssid,layer2security,macfiltering,wpapolicy,wpa2policy,wpa2encryption,authkeymgmt,pskformat,pskvalue,qosvalue,WMMpolicy,apcac,clientcac,maxallowclient,layer3security,radiusauthserv1,radiusauthserv2,radiusauthserv3,radiusaccserv1,radiusaccserv2,radiusaccserv3,ldapserv1,ldapserv2,ldapserv3,radiusauth,radiusacc,qid,userstatus,Anscor,localeap,localeapprofname,sessiontimeout) values(?,?,?,?,?,?," & blnmcastvlanfeature & "," & blnbroadcastssid & ",?," & blnmacfilter & "," & blnwpapolicy & "," & blnwpa2policy & ",?,?,?,?,?,?," & blnapcac & "," & blnclientcac & "," & Val(txtwlanmaxallowedclients.Text) & ",?,?,?,?,?,?,?,?,?,?," & blnradiusauthserver & "," & blnradiusaccserver & "," & gcurqid & "," & True & "," & True & "," & blnlocaleap & ",?," & Val(txtwlanensessiontimeout.Text) & ")", con)
         cmdinswlans.Parameters.AddWithValue("?", cbowlantype.Text)
         cmdinswlans.Parameters.AddWithValue("?", txtwlanprofname.Text)
         cmdinswlans.Parameters.AddWithValue("?", strssid)
@@ -429,7 +429,7 @@ Partial Public Class frmwirelesssimulator
         cmdinswlans.Parameters.AddWithValue("?", cboldapserv3.Text)
         ' The EAP profile name is stored with one leading space, e.g. " NA" when no profile is
         ' chosen.
-        cmdinswlans.Parameters.AddWithValue("?", " " & strlayer3sec)
+        cmdinswlans.Parameters.AddWithValue("?", " " & streapprofname)
         cmdinswlans.ExecuteNonQuery()
 
         ' The layer 3 row is keyed by the same profile name and qid as the WLAN row just inserted.
@@ -538,7 +538,7 @@ Partial Public Class frmwirelesssimulator
     ''' </summary>
     Private Sub update_wlans_details()
         Dim strauthcypher As String
-        Dim strlayer3sec As String
+        Dim streapprofname As String
         Dim cmdupd As OleDbCommand
         If chkwpaaes.Checked = True And chkwpatkip.Checked = False Then
             strauthcypher = "AES"
@@ -550,8 +550,8 @@ Partial Public Class frmwirelesssimulator
             strauthcypher = "NA"
         End If
         If txtpskformat.Text = "" Then txtpskformat.Text = "NA"
-        strlayer3sec = cboeapprofname.Text
-        If strlayer3sec = "" Then strlayer3sec = "NA"
+        streapprofname = cboeapprofname.Text
+        If streapprofname = "" Then streapprofname = "NA"
 
         cmdupd = New OleDbCommand("update tbl_wlans set wlanstatus=?,radiopolicy=?,interfacegroup=?,mcastvlanfeature=?,broadcastssid=?,layer2security=?,macfiltering=?,wpapolicy=?,wpa2policy=?,wpa2encryption=?,authkeymgmt=?,pskformat=?,pskvalue=?,qosvalue=?,WMMpolicy=?,apcac=?,clientcac=?,maxallowclient=?,layer3security=?,radiusauthserv1=?,radiusauthserv2=?,radiusauthserv3=?,radiusaccserv1=?,radiusaccserv2=?,radiusaccserv3=?,ldapserv1=?,ldapserv2=?,ldapserv3=?,radiusauth=?,radiusacc=?,localeap=?,localeapprofname=?,sessiontimeout=? where wlanprofname=? and qid=?", con)
         cmdupd.Parameters.AddWithValue("?", chkwlanstatus.Checked)
@@ -585,7 +585,7 @@ Partial Public Class frmwirelesssimulator
         cmdupd.Parameters.AddWithValue("?", chkradiusauthserver.Checked)
         cmdupd.Parameters.AddWithValue("?", chkradiusaccserver.Checked)
         cmdupd.Parameters.AddWithValue("?", chklocaleap.Checked)
-        cmdupd.Parameters.AddWithValue("?", " " & strlayer3sec)
+        cmdupd.Parameters.AddWithValue("?", " " & streapprofname)
         cmdupd.Parameters.AddWithValue("?", Val(txtwlanensessiontimeout.Text))
         cmdupd.Parameters.AddWithValue("?", lblwlanprofname.Text)
         cmdupd.Parameters.AddWithValue("?", gcurqid)

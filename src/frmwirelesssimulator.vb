@@ -74,15 +74,15 @@ Partial Public Class frmwirelesssimulator
     ''' member such as Length or Trim on it before the first assignment throws
     ''' NullReferenceException.
     ''' </summary>
-    Private strtemptext As String
+    Private strwlanmode As String
 
     ''' <summary>
-    ''' Follows the same starting rule as strtemptext: Nothing until assigned, with one copy per
+    ''' Follows the same starting rule as strwlanmode: Nothing until assigned, with one copy per
     ''' form instance.
     ''' </summary>
     Private strradiustext As String
 
-    Private Const SC_RESTORE As Integer = 0
+    Private Const SIZE_RESTORED As Integer = 0
 
     ''' <summary>
     ''' &amp;H5 is the Win32 WM_SIZE message number, which Windows sends to a window after its size

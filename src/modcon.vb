@@ -25,15 +25,15 @@ Module modcon
             Throw
         End Try
     End Sub
-    Public Function CheckValidate(ByVal strFindin As String) As Boolean
+    Public Function IsValidIpAddress(ByVal strFindin As String) As Boolean
 
         Dim strRe As String = "^(([01]?\d\d?|2[0-4]\d|25[0-5])\.){3}([01]?\d\d?|25[0-5]|2[0-4]\d)$"
         Dim blnres As Boolean
-        Dim strRe1 As Regex
-        strRe1 = New Regex(strRe)
+        Dim objregex As Regex
+        objregex = New Regex(strRe)
         blnres = True
 
-        If strRe1.IsMatch(strFindin) Then
+        If objregex.IsMatch(strFindin) Then
         Else
             blnres = False
 
