@@ -3,11 +3,11 @@ Partial Public Class frmwirelesssimulator
 
     ''' <summary>
     ''' The Monitor, Controller and Wireless list screens share panelmonitor with the controller
-    ''' statistics and media streams screens of frmwirelesssimulator.MobilityMediaScreens.vb. Each one calls
-    ''' procto_showlist_inmonitorpanel, which sets the visibility of all seven controls, the font of
-    ''' lblmonitortext2 and the caption and size of butaddgroup, so the screens work in any order.
-    ''' The tables are fixed text in Courier New so the space-padded columns line up with the
-    ''' dashed rule.
+    ''' statistics and media streams screens of frmwirelesssimulator.MobilityMediaScreens.vb. Each
+    ''' one calls procto_showlist_inmonitorpanel, which sets the visibility of all seven controls,
+    ''' the font of lblmonitortext2 and the caption and size of butaddgroup, so the screens work in
+    ''' any order. The tables are fixed text in Courier New so the space-padded columns line up with
+    ''' the dashed rule.
     ''' </summary>
     Private Sub proctoenable_cdpneighbors()
         Call procto_showlist_inmonitorpanel("CDP > Interface Neighbors", _
@@ -331,7 +331,8 @@ Partial Public Class frmwirelesssimulator
     End Sub
     ''' <summary>
     ''' Band Select and Load Balancing reuse panelsnmpsyssummary with the mobility screens of
-    ''' frmwirelesssimulator.MobilityMediaScreens.vb, and set the size, place and value of the boxes they show.
+    ''' frmwirelesssimulator.MobilityMediaScreens.vb, and set the size, place and value of the boxes
+    ''' they show.
     ''' </summary>
     Private Sub proctoenable_bandselect()
         procto_vis_inviscontrols()

@@ -604,7 +604,8 @@ Partial Public Class frmwirelesssimulator
 
     ''' <summary>
     ''' The CIDs lists and the vendor certificates share panelmonitor with the ACL screens and the
-    ''' screens of frmwirelesssimulator.MobilityMediaScreens.vb. "sensors", "shunned", "cacert" and "idcert" pick the variant.
+    ''' screens of frmwirelesssimulator.MobilityMediaScreens.vb. "sensors", "shunned", "cacert" and
+    ''' "idcert" pick the variant.
     ''' </summary>
     Private Sub proctoenable_cids(ByVal strtext As String)
         If strtext = "sensors" Then
